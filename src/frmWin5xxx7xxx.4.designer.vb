@@ -1,0 +1,57 @@
+Partial Class frmWin5xxx7xxx
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents group_Product_Info As System.Windows.Forms.GroupBox
+    Friend WithEvents Verdion_value As System.Windows.Forms.Label
+    Friend WithEvents Verdion As System.Windows.Forms.Label
+    Friend WithEvents Model_name As System.Windows.Forms.Label
+    Friend WithEvents Model As System.Windows.Forms.Label
+    Friend WithEvents stell_limit_Button As System.Windows.Forms.Button
+    Friend WithEvents stell_limit As System.Windows.Forms.TextBox
+    Friend WithEvents group_Manual As System.Windows.Forms.GroupBox
+    Friend WithEvents trackbar_manual_right As System.Windows.Forms.TrackBar
+    Friend WithEvents trackbar_manual_left As System.Windows.Forms.TrackBar
+    Friend WithEvents lbl_manual_pos As System.Windows.Forms.Label
+    Friend WithEvents btn_pos_1200 As System.Windows.Forms.Button
+    Friend WithEvents btn_pos_1800 As System.Windows.Forms.Button
+    Friend WithEvents btn_pos_2100 As System.Windows.Forms.Button
+    Friend WithEvents btn_pos_1500 As System.Windows.Forms.Button
+    Friend WithEvents btn_pos_900 As System.Windows.Forms.Button
+    Friend WithEvents group_Auto As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_auto_START As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents rb_auto_step As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_auto_sweep As System.Windows.Forms.RadioButton
+    Friend WithEvents HScrollBar_auto As System.Windows.Forms.HScrollBar
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents group_FailSafe As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_failsafe_test_value As System.Windows.Forms.Label
+    Friend WithEvents chk_failsafe_test As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents prog_percent As System.Windows.Forms.ProgressBar
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents group_Deadband As System.Windows.Forms.GroupBox
+    Friend WithEvents group_OLP As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_OLP_off As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_OLP_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_OLP_50 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_OLP_20 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_OLP_40 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_OLP_30 As System.Windows.Forms.RadioButton
+    Friend WithEvents group_Program As System.Windows.Forms.GroupBox
+    Friend WithEvents Fail_Sfae As System.Windows.Forms.CheckBox
+    Friend WithEvents Direction As System.Windows.Forms.CheckBox
+    Friend WithEvents group_Speed As System.Windows.Forms.GroupBox
+    Friend WithEvents rb_speed_60 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_70 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_80 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_90 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_100 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_20 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_30 As System.Windows.Forms.RadioButton
+    Friend WithEvents rb_speed_40 As System.Windows.Forms.RadioButton
+End Class
