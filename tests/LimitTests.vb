@@ -17,6 +17,7 @@ Public Class LimitTests
         dlg.OHP_Out_Time = 65535
         dlg.OHP_Output_Rate = 2048
         dlg.proc_dsPIC_DB961(True)
+        dlg.panel_dsPIC_DB961_OHP.Visible = True
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                t.Stop()
