@@ -43,9 +43,9 @@ static void reset_servo(void)
 
     memset(d_reg, 0, sizeof d_reg);
     d_reg[0] = 945;        /* model D945 */
-    d_reg[2] = 1;
-    d_reg[4] = 40;         /* firmware */
-    d_reg[6] = 12045;      /* date YYDDD */
+    d_reg[2 / 2] = 1;
+    d_reg[4 / 2] = 40;     /* firmware */
+    d_reg[6 / 2] = 12045;  /* date YYDDD */
     d_reg[30 / 2] = 3000;  /* goal position, centre */
     d_reg[76 / 2] = 1500;
     d_reg[78 / 2] = 4;     /* dead band */
