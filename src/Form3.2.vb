@@ -24,6 +24,10 @@ Partial Public Class Form3
     Dim fff As Integer
     Dim ddd As Integer
     Dim fail_cnt As Integer
+    Dim iconoff, mope, sm, RPB, t3, t8, tc As Integer
+    Dim frbuf, frbuf_old, frbuf_cnt As Integer
+    Dim ff As String
+    Dim BW As System.IO.BinaryWriter
 #End Region
 
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
