@@ -28,7 +28,7 @@ Partial Public Class Form3
     End Sub
 
 
-    Private Sub Button67_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button67_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button67.Click
         HScrollBar15.Value = ((Manual.Value) / 4 + 750)
         TextBox19.Text = HScrollBar15.Value
         address = 76
@@ -50,7 +50,7 @@ Partial Public Class Form3
         write_p()
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button14.Click
         address = 70
         TextBox33.Text += 8
         high = CInt(TextBox33.Text) Mod 256
@@ -65,7 +65,7 @@ Partial Public Class Form3
         write_p()
     End Sub
 
-    Private Sub Button66_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button66_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button66.Click
 
         address = 70
         TextBox33.Text -= 8
@@ -84,7 +84,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Timer13_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer13_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer13.Tick
         ' Alternates the connected label between blue and red on each tick.
         If connected.ForeColor = Color.Blue Then
             connected.ForeColor = Color.Red
@@ -97,7 +97,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub spet1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub spet1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles spet1.Click
         sp2 = System.AppDomain.CurrentDomain.BaseDirectory
         With OpenFileDialog2
             .InitialDirectory = sp2 & "firmware"
@@ -112,7 +112,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ffd_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ffd_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ffd.TextChanged
         If ffd.Text = "valdania" Then
             tap.Visible = True
             Servo_ID.Text = 0
@@ -125,7 +125,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub spet2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub spet2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles spet2.Click
         fw()
     End Sub
     Sub fw()
@@ -319,7 +319,7 @@ Partial Public Class Form3
     End Sub
 
 
-    Private Sub OpenFileDialog2_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub OpenFileDialog2_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog2.FileOk
         RichTextBox1.Clear()
         ffd.Text = OpenFileDialog2.FileName
         ' Reads the whole file into bub one byte at a time, so bub must be at least as long as the
@@ -353,7 +353,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button68_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button68_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button68.Click
         ' 65535 is sent to address 110 as high 255, low 255.
         TextBox28.Text = 65535
         address = 110

@@ -120,7 +120,7 @@ Partial Public Class Form3
 
         If gNumDevices > 0 Then
             For a = 0 To gNumDevices - 1
-                For i = 0 To 35
+                For i = 0 To 38
                     ' The text is compared after each added character. Panel1 and Connect show
                     ' only the result of the last comparison.
                     sbuf(10) = sbuf(10) & Chr(buf4(i))
@@ -156,7 +156,7 @@ Partial Public Class Form3
         write(5) = low
         ' The header is left out of the checksum. For the connect packet with ID 0: (0+34+2+0+16)
         ' Mod 256 = 52.
-        write(6) = (write(1) + write(2) + write(3) + write(4) + write(5)) Mod 256
+        write(6) = (CInt(write(1)) + write(2) + write(3) + write(4) + write(5)) Mod 256
         SI_Write(gHandle, write(0), 7, (gNumDevices - 1), 0)
         System.Threading.Thread.Sleep(5)
         Write_Packet.Text = CStr(write(0)) & "," & CStr(write(1)) & "," & CStr(write(2)) & "," & CStr(write(3)) & "," & CStr(write(4)) & "," & CStr(write(5)) & "," & CStr(write(6))
@@ -173,7 +173,7 @@ Partial Public Class Form3
         read(2) = address
         read(3) = 0
         ' For example, ID 1 and address 34 give (1+34+0) Mod 256 = 35.
-        read(4) = (read(1) + read(2) + read(3)) Mod 256
+        read(4) = (CInt(read(1)) + read(2) + read(3)) Mod 256
         Read_Packet.Text = CStr(read(0)) & "," & CStr(read(1)) & "," & CStr(read(2)) & "," & CStr(read(3)) & "," & CStr(read(4))
         fff = 0
         ddd = 0
@@ -208,7 +208,7 @@ Partial Public Class Form3
                     ' The reply checksum covers bytes j+1 to j+5 but not the 105 header. A
                     ' mismatch resends the request, and 100 mismatches in one call end the loop
                     ' with "FAIL".
-                    chec = (return_p(j + 1) + return_p(j + 2) + return_p(j + 3) + return_p(j + 4) + return_p(j + 5)) Mod 256
+                    chec = (CInt(return_p(j + 1)) + return_p(j + 2) + return_p(j + 3) + return_p(j + 4) + return_p(j + 5)) Mod 256
                     If chec <> return_p(j + 6) Then
                         ok = ""
                         fail_cnt = fail_cnt + 1

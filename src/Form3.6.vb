@@ -652,12 +652,12 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Dim Dialog2 As New Dialog2
         Dim m As Integer
 
-        ' TextBox1 must hold a whole number, or the implicit conversion throws.
-        m = TextBox1.Text
+        ' TextBox18 (Status Flag) must hold a whole number, or the implicit conversion throws.
+        m = TextBox18.Text
 
         ' Decodes from the highest bit down, removing each bit it finds with Mod. Bits 0x40 and
         ' 0x80 have no checkbox. For example, 0x2005 checks CheckBox14, CheckBox3 and CheckBox1.

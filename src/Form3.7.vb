@@ -5,7 +5,7 @@ Partial Public Class Form3
 
     ''' <summary>
     ''' Checking opens Panel4 and spreads TextBox32's value over the bit boxes. Unchecking sums the
-    ''' boxes into TextBox17, hides the panel and writes address 72.
+    ''' boxes into TextBox32, hides the panel and writes address 72.
     ''' </summary>
     Private Sub CheckBox16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox16.CheckedChanged
         If CheckBox16.Checked = True Then
@@ -105,12 +105,11 @@ Partial Public Class Form3
                 sm = sm + 1
             End If
 
-            TextBox17.Text = sm
+            TextBox32.Text = sm
             Panel4.Visible = False
             address = 72
             ' high takes value Mod 256 and low takes value \ 256, so 1000 gives high = 232 and low
-            ' = 3. Empty or non-numeric text makes CInt throw InvalidCastException before write_p
-            ' runs, and by then TextBox17 and the panel have already changed.
+            ' = 3.
             high = CInt(TextBox32.Text) Mod 256
             low = CInt(TextBox32.Text) \ 256
             write_p()
@@ -140,12 +139,12 @@ Partial Public Class Form3
             ' The value is rebuilt from zero here, so whatever sm held before does not carry into
             ' the result.
             If CheckBox134.Checked = True Then
-                sm = 1
+                sm = 2
             Else
                 sm = 0
             End If
             If CheckBox131.Checked = True Then
-                sm = sm + 2
+                sm = sm + 1
             Else
                 sm = sm + 0
             End If
@@ -314,7 +313,7 @@ Partial Public Class Form3
         write_p()
     End Sub
 
-    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
         address = 98
         high = CInt(TextBox8.Text) Mod 256
         low = CInt(TextBox8.Text) \ 256

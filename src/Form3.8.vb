@@ -483,7 +483,7 @@ Partial Public Class Form3
     ''' <summary>
     ''' Same split as the other write buttons, for address 196.
     ''' </summary>
-    Private Sub Button69_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button69_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click
         address = 196
         high = CInt(TextBox9.Text) Mod 256
         low = CLng(TextBox9.Text) \ 256
@@ -567,7 +567,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub RadioButton21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton21.CheckedChanged
         ' Preset level 100. The same four writes as the other presets follow: 156 gets the level,
         ' 152 gets 200, 154 gets 3, and 112 gets 65535.
         TextBox59.Text = 100
@@ -589,7 +589,7 @@ Partial Public Class Form3
         Call write_p()
     End Sub
 
-    Private Sub RadioButton16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton16.CheckedChanged
         ' Preset level 10. TextBox59 is set first because the write below takes its value from the
         ' box.
         TextBox59.Text = 10
@@ -612,7 +612,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub RadioButton18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton18.CheckedChanged
         TextBox59.Text = 20
         address = 156
         high = CInt(TextBox59.Text) Mod 256
@@ -632,7 +632,7 @@ Partial Public Class Form3
         Call write_p()
     End Sub
 
-    Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton20.CheckedChanged
         TextBox59.Text = 30
         address = 156
         high = CInt(TextBox59.Text) Mod 256
@@ -652,7 +652,7 @@ Partial Public Class Form3
         Call write_p()
     End Sub
 
-    Private Sub RadioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton19.CheckedChanged
         TextBox59.Text = 40
         address = 156
         high = CInt(TextBox59.Text) Mod 256
@@ -672,7 +672,7 @@ Partial Public Class Form3
         Call write_p()
     End Sub
 
-    Private Sub RadioButton17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton17.CheckedChanged
         TextBox59.Text = 50
         address = 156
         high = CInt(TextBox59.Text) Mod 256
@@ -704,7 +704,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         ' File.Create replaces any existing file of that name.
         BW = New BinaryWriter(File.Create(SaveFileDialog1.FileName))
 

@@ -33,12 +33,12 @@ Partial Public Class Form3
 
         address = &H38
         high = CInt(TextBox35.Text) Mod 256
-        low = CInt(TextBox14.Text) \ 256
+        low = CInt(TextBox35.Text) \ 256
         write_p()
 
         address = &H3A
         high = CInt(TextBox34.Text) Mod 256
-        low = CInt(TextBox15.Text) \ 256
+        low = CInt(TextBox34.Text) \ 256
         write_p()
 
         address = &H4C
@@ -369,7 +369,7 @@ Partial Public Class Form3
     ''' Reads a parameter file as little-endian 16-bit words into bufRP, shows them on the form,
     ''' then starts Timer7 so the same values are written to the servo.
     ''' </summary>
-    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         BR = New System.IO.BinaryReader(System.IO.File.OpenRead(OpenFileDialog1.FileName))
         Dim i As Integer = 0
         length = BR.BaseStream.Length
@@ -504,14 +504,14 @@ Partial Public Class Form3
     Private Sub respons_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles respons.SelectedIndexChanged
 
     End Sub
-    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         SI_GetNumDevices(gNumDevices)
         SI_GetProductString(gNumDevices - 1, buf4(0), 0)
         sbuf(10) = ""
         ' The device list is polled on each tick. When it is empty, the adapter counts as gone.
         If gNumDevices > 0 Then
             For a = 0 To gNumDevices - 1 Step 1
-                For i = 0 To 35 Step 1
+                For i = 0 To 38 Step 1
                     sbuf(10) += Chr(buf4(i))
                     If (sbuf(10) = "valdania_bl_servo_interface_model_#_001") Then
                         cNumDevices = a
@@ -561,7 +561,7 @@ Partial Public Class Form3
     ''' Runs once per loaded file. It writes all settings, then the &amp;H46 and &amp;H1E registers,
     ''' then stops itself.
     ''' </summary>
-    Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer7.Tick
         ProgressBar6.Value = 0
         open_para()
         address = &H46

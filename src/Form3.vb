@@ -12,9 +12,9 @@ Partial Public Class Form3
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Bounds are upper indices, so each array holds one more element: buf4 has 37 bytes, 0 to 36.
+    ''' Bounds are upper indices, so each array holds one more element: buf4 has 40 bytes, 0 to 39.
     ''' </summary>
-    Dim buf4(36) As Byte
+    Dim buf4(39) As Byte
     Dim buf5(10000) As Byte
     Dim sbuf(10) As String
     Dim bui(16000) As Integer '----------------{16000}
