@@ -18,10 +18,16 @@ Public Class SplashScreen2
         Dim lines() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\dpc11.log")
         If lines.Length < 2 Then Exit Sub
         If lines(1) = "1" Then
-            btn_D_Series.PerformClick()
+            btn_D_Series_Click(Nothing, Nothing)
         ElseIf lines(1) = "3" Then
             btn_HS_5_7.PerformClick()
         End If
+    End Sub
+
+    Private Sub btn_D_Series_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_D_Series.Click
+        Dim f As New Form3
+        f.Show()
+        Me.Close()
     End Sub
 
 End Class
