@@ -76,7 +76,7 @@ Partial Public Class Form3
         ' The second line of dpc11.log picks which menu item is checked. Values 0 to 3 are
         ' handled, and any other value leaves the checks unchanged. The file must have at least
         ' two lines.
-        RichTextBox3.LoadFile(sp2 & "\dpc11.log", RichTextBoxStreamType.PlainText)
+        RichTextBox3.Lines = IO.File.ReadAllLines(sp2 & "\dpc11.log")
         If RichTextBox3.Lines(1) = "0" Then
             StartWindowToolStripMenuItem_d.Checked = True
             DToolStripMenuItem_d.Checked = False

@@ -177,6 +177,7 @@ Public Class Form3Tests
         Dim f = Open(False)
         f.DToolStripMenuItem_d.PerformClick()
         Assert.Equal("1", IO.File.ReadAllLines(log)(1))
+        Assert.True(Open(False).DToolStripMenuItem_d.Checked)
         f.StartWindowToolStripMenuItem_d.PerformClick()
         Assert.Equal("0", IO.File.ReadAllLines(log)(1))
 
