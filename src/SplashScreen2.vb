@@ -15,6 +15,8 @@ Public Class SplashScreen2
     End Sub
 
     Private Sub SplashScreen2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Only when the program starts: a window going back to the start window is still open.
+        If Application.OpenForms.Count > 1 Then Exit Sub
         Dim lines() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\dpc11.log")
         If lines.Length < 2 Then Exit Sub
         If lines(1) = "1" Then

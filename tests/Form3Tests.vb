@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Reflection
-
 Public Class Form3Tests
     Implements IDisposable
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Helpers the tests share: pumping the message loop, closing the MessageBoxes that
 ''' handlers open, calling a form's private handlers, and the stand-in's two test hooks.</summary>
 Module UI
