@@ -53,11 +53,11 @@ Partial Public Class Form3
             End If
             If sm / 8 >= 1 Then
                 sm = sm Mod 8
+                CheckBox119.Checked = True
             End If
             If sm / 4 >= 1 Then
                 sm = sm Mod 4
                 CheckBox129.Checked = True
-                CheckBox119.Checked = True
             End If
             If sm / 2 >= 1 Then
                 sm = sm Mod 2

@@ -217,12 +217,13 @@ Public Class Form3Tests
     <Fact>
     Public Sub BitFieldPanelsEncodeWhatTheyDecode()
         Dim f = Open()
-        f.TextBox32.Text = "8193"
+        f.TextBox32.Text = "8197"
         f.CheckBox16.Checked = True
-        Assert.True(f.CheckBox114.Checked And f.CheckBox115.Checked)
+        Assert.True(f.CheckBox114.Checked And f.CheckBox129.Checked And f.CheckBox115.Checked)
+        Assert.False(f.CheckBox119.Checked)
         f.CheckBox16.Checked = False
-        Assert.Equal("8193", f.TextBox32.Text)
-        Assert.Equal(8193, Reg(f, 72))
+        Assert.Equal("8197", f.TextBox32.Text)
+        Assert.Equal(8197, Reg(f, 72))
 
         f.TextBox31.Text = "2"
         f.CheckBox15.Checked = True
