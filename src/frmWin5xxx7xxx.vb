@@ -123,6 +123,11 @@ Partial Public Class frmWin5xxx7xxx
     Dim address As Integer
     Dim cmd As Integer
     Dim data As Integer
+    Dim check_sum As Integer
+    ''' <summary>
+    ''' read_servo's loop counter; a field because read_servo sends address = cnt after its loops.
+    ''' </summary>
+    Dim cnt As Integer
     Dim high As Integer
     Dim low As Integer
     ''' <summary>
@@ -137,6 +142,11 @@ Partial Public Class frmWin5xxx7xxx
     Dim wshshell As Object
     ' string
     Dim sp As String
+    Dim sp2 As String
+    ''' <summary>
+    ''' Empty selects the USB link (SI_*); a port name would select serialport. Nothing sets it.
+    ''' </summary>
+    Dim s_com_port As String = ""
     Dim Model_namet As String
     Dim ok As String
     Dim dd As String
