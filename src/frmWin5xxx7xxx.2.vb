@@ -7,6 +7,74 @@ Partial Public Class frmWin5xxx7xxx
     ''' </summary>
     Public WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ' Any handle from before is closed first, and errors are ignored so loading goes on
+            ' when nothing is open.
+            Call SI_Close(gHandle)
+
+        Catch ex As Exception
+        End Try
+
+        sp2 = AppDomain.CurrentDomain.BaseDirectory
+        ' The second line of the log file, "0" to "3", picks which start-window menu item is
+        ' checked. Any other value leaves all four unchanged.
+        RichTextBox3.LoadFile(sp2 & "\dpc11.log", RichTextBoxStreamType.PlainText)
+
+        ' setting up the start window.
+        If RichTextBox3.Lines(1) = "0" Then
+            StartWindowToolStripMenuItem.Checked = True
+            DToolStripMenuItem.Checked = False
+            HSB9XXXToolStripMenuItem.Checked = False
+            HS57ToolStripMenuItem.Checked = False
+
+        ElseIf RichTextBox3.Lines(1) = "1" Then
+            StartWindowToolStripMenuItem.Checked = False
+            DToolStripMenuItem.Checked = True
+            HSB9XXXToolStripMenuItem.Checked = False
+            HS57ToolStripMenuItem.Checked = False
+
+        ElseIf RichTextBox3.Lines(1) = "2" Then
+            StartWindowToolStripMenuItem.Checked = False
+            DToolStripMenuItem.Checked = False
+            HSB9XXXToolStripMenuItem.Checked = True
+            HS57ToolStripMenuItem.Checked = False
+
+        ElseIf RichTextBox3.Lines(1) = "3" Then
+            StartWindowToolStripMenuItem.Checked = False
+            DToolStripMenuItem.Checked = False
+            HSB9XXXToolStripMenuItem.Checked = False
+            HS57ToolStripMenuItem.Checked = True
+
+        End If
+        ' setting up the start window ends.
+
+        ' checking ports. making connection to the servo.
+        Call SI_GetNumDevices(gNumDevices)
+        Call SI_GetProductString(gNumDevices - 1, buf4(0), 0)
+        If gNumDevices > 0 Then
+            For a = 0 To gNumDevices - 1
+                For i = 0 To 38
+                    sbuf(10) = sbuf(10) & Chr(buf4(i))
+
+                    'checking for the port assignments.
+                    If "valdania_bl_servo_interface_model_#_001" = sbuf(10) Then
+                        ' The panel turning green marks the interface as found. Timer4 checks this
+                        ' before it reopens the port.
+                        cNumDevices = a   'assign the varaibles to the port no.
+                        panel_interface_connection.BackColor = Color.Green 'change the activated portno color
+                        Call SI_SetTimeouts(1000, 1000) 'read times.
+                        Call SI_Open(cNumDevices, gHandle) 'open the port
+                        Call SI_FlushBuffers(gHandle, 1, 1) 'fush the port
+                        Call SI_SetBaudRate(gHandle, 19200) ' change the port baurd.
+                        Call SI_SetFlowControl(gHandle, 0, 0, 0, 0, 0, 0) 'setting the flowcontrol
+                    Else
+                        panel_interface_connection.BackColor = Color.Red 'change the activated portno color
+                    End If
+                Next i
+            Next
+        End If
+    End Sub
     Public Sub read_write_eep()
         TextBox3.Text = address
         ' The frame is sent three times with a 5 ms pause, and only the reply from the last pass
@@ -109,6 +177,25 @@ Partial Public Class frmWin5xxx7xxx
         System.Threading.Thread.Sleep(5)
     End Sub
 
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        'write value to the selected servo and then check on the read again the data that was entered into the servo as well as the register
+        cmd = 101
+        address = c
+        data = 0
+        Call read_write_eep()
+        ' The reply's bytes 4 and 5 form a 16-bit value, high byte first, so 0x12, 0x34 gives
+        ' 4660.
+        TextBox9.Text = return_p(4) * 256 + return_p(5)
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        pos += 1
+        TextBox6.Text = value(pos)
+    End Sub
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Sets pos back to the first entry of value. Button1 steps forward one entry per click.
+        pos = 0
+        TextBox6.Text = value(pos)
+    End Sub
     Sub mn2() 'changes the value of movement to speed the first bar.
         If Manual2.Value > 1500 Then
             ' Manual runs on four times the scale of Manual2, with 1500 on Manual2 matching 6000
@@ -121,6 +208,93 @@ Partial Public Class frmWin5xxx7xxx
         End If
         If Manual2.Value = 1500 Then
             Manual.Value = Manual2.Value * 4
+        End If
+    End Sub
+    Private Sub Manual2_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Manual2.Scroll
+        Call mn2()
+    End Sub
+    Private Sub Manual_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Manual.Scroll
+        'Mode2- changes the speed of the second bar.
+        If (Manual.Value > 6000) Then
+            ' Inverse of mn2, so a Manual value of 7800 with Maximum 9600 maps back to 1500 + 450
+            ' * (600 / 900) = 1800.
+            Manual2.Value = CInt(1500 - ((6000 - Manual.Value) / 4) * (600 / ((Manual.Maximum / 4) - 1500)))
+        End If
+
+        If (Manual.Value < 6000) Then
+            Manual2.Value = CInt(1500 + ((Manual.Value - 6000) / 4) * (600 / (1500 - (Manual.Minimum / 4))))
+        End If
+
+        ' The centre is handled on its own so that the three branches never overlap.
+        If (Manual.Value = 6000) Then
+            Manual2.Value = CInt(Manual.Value / 4)
+        End If
+    End Sub
+
+    Private Sub Connect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Connect.CheckedChanged
+        'setting for the connect button.
+        Timer4.Start()
+    End Sub
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        'connection. end of the connection button.
+        If btn_Connect.Checked = True Then
+            start_open = False
+            ' code to delay the transmission to make sure the 54 is transmitted
+            System.Threading.Thread.Sleep(10)
+            Call SI_CheckRXQueue(gHandle, buf2, buf3)
+            Call SI_Read(gHandle, return_p(0), buf2, 0, 0)
+
+            ' Reopens the port closed on an earlier tick, but only if the interface was matched at
+            ' load (green panel).
+            If port_open = True And panel_interface_connection.BackColor = Color.Green Then
+                Call SI_Open(cNumDevices, gHandle) 'open the port
+                Call SI_SetBaudRate(gHandle, 19200) ' change the port baurd.
+                Call SI_SetFlowControl(gHandle, 0, 0, 0, 0, 0, 0) 'setting the flowcontrol
+                port_open = False
+            End If
+
+            ' A reply starting with 2B hex is echoed back as a single byte. After that the servo
+            ' settings are read and polling stops.
+            If return_p(0) = &H2B Then
+                Call SI_Write(gHandle, return_p(0), 1, gNumDevices - 1, 0)
+                ccr = 0
+                dc = 0
+                fc = 0
+                chk_EPA_Setting.Enabled = True
+                prog_percent.Value = 10
+                ' This pause blocks the form for 300 ms between the two progress steps.
+                System.Threading.Thread.Sleep(300)
+                prog_percent.Value += 10
+                TextBox17.Text = prog_percent.Value
+                read_servo()
+                Timer4.Stop()
+            Else
+                ' After more than 50 ticks with no reply, the label switches between blue and red
+                ' and the port is closed, so the next tick reopens it.
+                If lbl_connect_info.ForeColor = Color.Blue And ccr > 50 Then
+                    lbl_connect_info.ForeColor = Color.Red
+                    ccr = 0
+                    Call SI_Close(gHandle)
+                    port_open = True
+
+                ElseIf lbl_connect_info.ForeColor = Color.Red And ccr > 50 Then
+                    lbl_connect_info.ForeColor = Color.Blue
+                    ccr = 0
+                    Call SI_Close(gHandle)
+                    port_open = True
+                Else
+                    ccr += 1
+                End If
+
+                ' check_servo is never cleared in this form, so the message is written once.
+                If check_servo = False Then
+                    ' if servo reply is not the expected values show again the connect readings
+                    check_servo = True
+                    lbl_connect_info.Text = "Please re-connect the servo."
+                End If
+            End If
+        Else
+            Timer1.Stop()
         End If
     End Sub
 

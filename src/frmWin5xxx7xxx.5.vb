@@ -54,6 +54,10 @@ Partial Public Class frmWin5xxx7xxx
                 Else
                     aneg.Text = 255
                     lbl_EPA_Left.Text = 255
+                    cmd = 98
+                    address = 20
+                    data = aneg.Text
+                    buf5(address) = data
                     Call read_write_eep()
 
                     If Verdion_value.Text > 30 Then
@@ -121,6 +125,10 @@ Partial Public Class frmWin5xxx7xxx
                 Else
                     apos.Text = 255
                     lbl_EPA_Right.Text = 255
+                    cmd = 98
+                    address = 19
+                    data = apos.Text
+                    buf5(address) = data
                     Call read_write_eep()
 
                     If Verdion_value.Text > 30 Then

@@ -548,4 +548,44 @@ Partial Public Class frmWin5xxx7xxx
         Timer_WriteParams.Start()
     End Sub
 
+    Private Sub Button10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_start_window.CheckedChanged
+        Timer1.Stop()
+        Timer2.Stop()
+        Timer3.Stop()
+        Timer4.Stop()
+        Timer5.Stop()
+        Timer6.Stop()
+        Timer_WriteParams.Stop()
+        ' Flow control is cleared and the handle closed only after all seven timers are stopped.
+        SI_SetFlowControl(gHandle, 0, 0, 0, 0, 0, 0)
+        SI_Close(gHandle)
+        System.Threading.Thread.Sleep(100)
+        Dim s As New SplashScreen2
+        s.Show()
+        System.Threading.Thread.Sleep(100)
+        Me.Close()
+        System.Threading.Thread.Sleep(100)
+
+    End Sub
+
+    Private Sub GroupBox4_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles group_Auto.Enter
+
+    End Sub
+
+    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text_failsafe_info.TextChanged
+
+        ' One exact text shows the tab pages. The other hides both the tab pages and this entry
+        ' box.
+        If text_failsafe_info.Text = "valdania" Then
+            TabControl1.Visible = True
+            sss = 0
+
+        ElseIf text_failsafe_info.Text = "rcd" Then
+            TabControl1.Visible = False
+            text_failsafe_info.Visible = False
+            sss = 0
+        End If
+
+    End Sub
+
 End Class

@@ -92,16 +92,16 @@ Partial Public Class frmWin5xxx7xxx
 
     End Sub
 
-    Private Sub hs_deadband_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Private Sub hs_deadband_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hs_deadband.Scroll
         lbl_deadband_value.Text = hs_deadband.Value.ToString
     End Sub
 
-    Private Sub hs_deadband_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub hs_deadband_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hs_deadband.ValueChanged
         lbl_deadband_value.Text = hs_deadband.Value.ToString
     End Sub
 
 
-    Private Sub btn_set_deadband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_set_deadband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_set_deadband.Click
         ' Timer1 stays off while both writes run and is turned back on after.
         Timer1.Enabled = False
         cmd = 98                             'DB update

@@ -1,7 +1,7 @@
 Partial Class frmWin5xxx7xxx
     Inherits System.Windows.Forms.Form
 
-    Private buf4(36) As Byte
+    Private buf4(39) As Byte
     Private mona(100) As Char
     Private buf5(10000) As Byte
     Private sbuf(10) As String
