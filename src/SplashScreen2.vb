@@ -20,12 +20,18 @@ Public Class SplashScreen2
         If lines(1) = "1" Then
             btn_D_Series_Click(Nothing, Nothing)
         ElseIf lines(1) = "3" Then
-            btn_HS_5_7.PerformClick()
+            btn_HS_5_7_Click(Nothing, Nothing)
         End If
     End Sub
 
     Private Sub btn_D_Series_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_D_Series.Click
         Dim f As New Form3
+        f.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub btn_HS_5_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_HS_5_7.Click
+        Dim f As New frmWin5xxx7xxx
         f.Show()
         Me.Close()
     End Sub
