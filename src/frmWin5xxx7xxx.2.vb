@@ -18,8 +18,9 @@ Partial Public Class frmWin5xxx7xxx
 
         sp2 = AppDomain.CurrentDomain.BaseDirectory
         ' The second line of the log file, "0" to "3", picks which start-window menu item is
-        ' checked. Any other value leaves all four unchanged.
-        RichTextBox3.LoadFile(sp2 & "\dpc11.log", RichTextBoxStreamType.PlainText)
+        ' checked. Any other value leaves all four unchanged. ReadAllLines also splits the
+        ' CR-only file the menus write, which RichTextBox under Mono reads as one line.
+        RichTextBox3.Lines = IO.File.ReadAllLines(sp2 & "\dpc11.log")
 
         ' setting up the start window.
         If RichTextBox3.Lines(1) = "0" Then

@@ -53,7 +53,7 @@ Public Class HS57Tests
 
     <Fact>
     Public Sub S1_Line2Of3OpensThisWindow_S2_StartWindowBringsTheStartWindowBack()
-        IO.File.WriteAllText(log, vbLf & "3" & vbLf)
+        IO.File.WriteAllText(log, vbCr & "3")
         Dim s As New MelreZo.SplashScreen2
         s.Show()
         Dim f = Application.OpenForms.OfType(Of MelreZo.frmWin5xxx7xxx).Single()
