@@ -8,6 +8,8 @@ Public Class SplashScreen2
     Friend WithEvents btn_D_Series As New Button With {.Text = "D-SERIES", .Location = New Point(20, 20), .Size = New Size(120, 40)}
     Friend WithEvents btn_HS_5_7 As New Button With {.Text = "HS-5/7", .Location = New Point(160, 20), .Size = New Size(120, 40)}
 
+    Private Shared started As Boolean
+
     Public Sub New()
         Text = "MelreZo"
         ClientSize = New Size(300, 80)
@@ -15,8 +17,9 @@ Public Class SplashScreen2
     End Sub
 
     Private Sub SplashScreen2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Only when the program starts: a window going back to the start window is still open.
-        If Application.OpenForms.Count > 1 Then Exit Sub
+        ' Only when the program starts, not when a window goes back to the start window.
+        If started Then Exit Sub
+        started = True
         Dim lines() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\dpc11.log")
         If lines.Length < 2 Then Exit Sub
         If lines(1) = "1" Then

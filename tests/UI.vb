@@ -35,7 +35,8 @@ Module UI
         Return m.Invoke(obj, args)
     End Function
 
-    ''' <summary>Closes every window a test left open and powers the stand-in servo up anew.</summary>
+    ''' <summary>Closes every window a test left open, powers the stand-in servo up anew, and lets the
+    ''' next start window be the program's first again.</summary>
     Public Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
@@ -43,6 +44,7 @@ Module UI
         Pump(50)
         SIStub_SetAttached(1)
         SIStub_Reset()
+        GetType(MelreZo.SplashScreen2).GetField("started", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, False)
     End Sub
 
 End Module

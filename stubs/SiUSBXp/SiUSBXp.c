@@ -5,12 +5,14 @@
  * At 19200 baud the servo is an HS-5/7 servo (4-byte frames on a 256-byte memory), at 115200 a
  * D-series servo (16-bit registers, firmware upload). Replies are queued inside SI_Write and
  * built from the servo's memory; what is written is stored there.
+ * The HS-5/7 servo's firmware version is 35, or SIUSBXP_HS_VERSION when that is set: the window
+ * opens the fail-safe test only for versions 23 to 30, and Resolution High only above 30.
  */
 #include <stdint.h>
+#include <stdlib.h>
 #include <string.h>
 
 #define HANDLE ((void *)0x5A)
-#define HS_VERSION 35
 static const char product[40] = "valdania_bl_servo_interface_model_#_001";
 
 static int attached = 1, is_open, baud, hs_ready, boot;
@@ -18,6 +20,7 @@ static uint8_t rxq[70000];
 static int rx_len;
 static uint8_t hs_mem[256];
 static int hs_pulse;             /* last move, in quarter microseconds */
+static int hs_version;
 static uint16_t d_reg[128];      /* D-series registers, index = address / 2 */
 static uint8_t image[65536 + 16];     /* firmware image stored by the boot loader */
 
@@ -40,6 +43,7 @@ static void reset_servo(void)
     memcpy(hs_mem + 96, "HS-7XXX", 7);            /* model name */
     for (i = 0; i < 36; i++) hs_mem[129 + i] = hs_mem[i];   /* RAM copy */
     hs_pulse = 6000;
+    hs_version = getenv("SIUSBXP_HS_VERSION") ? atoi(getenv("SIUSBXP_HS_VERSION")) : 35;
 
     memset(d_reg, 0, sizeof d_reg);
     d_reg[0] = 945;        /* model D945 */
@@ -89,7 +93,7 @@ static void hs_frame(const uint8_t *f)
     case 97:  r[4] = hs_mem[f[1]]; break;
     case 101: pos = hs_position(); r[4] = (uint8_t)(pos >> 8); r[5] = (uint8_t)pos; break;
     case 102: hs_pulse = f[1] * 256 + f[2]; break;
-    case 103: r[4] = HS_VERSION; break;
+    case 103: r[4] = (uint8_t)hs_version; break;
     default: return;
     }
     queue(r, 6);
