@@ -29,19 +29,6 @@ Public Class Form3Tests
         Return CInt(f.TextBox2.Text)
     End Function
 
-    ''' <summary>Does what the user does in the next modal window (a file dialog, Dialog2), then closes it.</summary>
-    Private Sub OnModal(ByVal act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name <> "MessageBoxForm")
-                               If m Is Nothing Then Return
-                               t.Stop()
-                               act(m)
-                               m.Close()
-                           End Sub
-        t.Start()
-    End Sub
-
     ''' <summary>The user picks a file in the file dialog that opens next.</summary>
     Private Sub PickFile(ByVal f As MelreZo.Form3, ByVal dlg As FileDialog, ByVal handler As String, ByVal path As String)
         OnModal(Sub(m)

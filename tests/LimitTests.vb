@@ -18,12 +18,7 @@ Public Class LimitTests
         dlg.OHP_Output_Rate = 2048
         dlg.proc_dsPIC_DB961(True)
         dlg.panel_dsPIC_DB961_OHP.Visible = True
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               t.Stop()
-                               user(dlg)
-                           End Sub
-        t.Start()
+        OnModal(Sub(m) user(dlg))
         dlg.ShowDialog()
         If dlg.ok Then dlg.proc_dsPIC_DB961(False)
         Return dlg

@@ -28,6 +28,19 @@ Module UI
         Loop While DateTime.Now < t
     End Sub
 
+    ''' <summary>Does what the user does in the next modal window (a file dialog, Dialog2), then closes it.</summary>
+    Public Sub OnModal(ByVal act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim m = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Modal AndAlso x.GetType().Name <> "MessageBoxForm")
+                               If m Is Nothing Then Return
+                               t.Stop()
+                               act(m)
+                               m.Close()
+                           End Sub
+        t.Start()
+    End Sub
+
     ''' <summary>Calls a private method of obj by name, as its event would.</summary>
     Public Function Run(ByVal obj As Object, ByVal name As String, ParamArray args() As Object) As Object
         Dim m = obj.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
