@@ -6,10 +6,6 @@ Public Class HS57Tests
     Private Const Done As String = "Servo Connection is Complete."
     Private ReadOnly log As String = AppDomain.CurrentDomain.BaseDirectory & "dpc11.log"
 
-    Public Sub New()
-        Messages.Clear()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         IO.File.WriteAllText(log, vbLf & "0" & vbLf)
         CloseAll()

@@ -5,7 +5,7 @@ Module UI
     Public Declare Sub SIStub_Reset Lib "SiUSBXp.dll" ()
     Public Declare Sub SIStub_SetAttached Lib "SiUSBXp.dll" (ByVal attached As Integer)
 
-    ''' <summary>Texts of the MessageBoxes closed since the last call.</summary>
+    ''' <summary>Texts of the MessageBoxes closed since the last CloseAll.</summary>
     Public ReadOnly Messages As New List(Of String)
 
     Private WithEvents closer As New Timer With {.Interval = 50, .Enabled = True}
@@ -49,7 +49,7 @@ Module UI
     End Function
 
     ''' <summary>Closes every window a test left open, powers the stand-in servo up anew, and lets the
-    ''' next start window be the program's first again.</summary>
+    ''' next start window be the program's first again; Messages starts empty.</summary>
     Public Sub CloseAll()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
@@ -57,6 +57,7 @@ Module UI
         Pump(50)
         SIStub_SetAttached(1)
         SIStub_Reset()
+        Messages.Clear()
         GetType(MelreZo.SplashScreen2).GetField("started", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, False)
     End Sub
 
