@@ -474,6 +474,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 20
         data = aneg.Text
+        buf5(address) = CInt(data)
         read_write_eep()
 
         If (Verdion_value.Text > 30) Then
@@ -599,11 +600,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 29
         data = type.Text
+        buf5(address) = CInt(data)
         read_write_eep()
 
         cmd = &H64
         address = 159
         data = type.Text
+        buf5(address) = CInt(data)
         read_write_eep()
     End Sub
 
@@ -611,11 +614,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 32
         data = diss_limit.Text
+        buf5(address) = CInt(data)
         read_write_eep()
 
         cmd = &H64
         address = 161
         data = diss_limit.Text
+        buf5(address) = CInt(data)
         read_write_eep()
     End Sub
 
@@ -623,11 +628,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 33
         data = stell_limit.Text
+        buf5(address) = CInt(data)
         read_write_eep()
 
         cmd = &H64
         address = 162
         data = stell_limit.Text
+        buf5(address) = CInt(data)
         read_write_eep()
     End Sub
 
@@ -635,11 +642,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 34
         data = high_reg.Text
+        buf5(address) = CInt(data)
         read_write_eep()
 
         cmd = &H64
         address = 164
         data = high_reg.Text
+        buf5(address) = CInt(data)
         read_write_eep()
     End Sub
 
@@ -647,11 +656,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 35
         data = stretch.Text
+        buf5(address) = CInt(data)
         read_write_eep()
 
         cmd = &H64
         address = 164
         data = stretch.Text
+        buf5(address) = CInt(data)
         read_write_eep()
     End Sub
 

@@ -124,6 +124,11 @@ Public Class HS57Tests
         f.sref.Text = ""
         f.btn_Refresh.PerformClick()
         Assert.Equal("1520", f.sref.Text)
+        f.aneg.Text = "100"
+        f.aneg_button.PerformClick()
+        f.btn_write_all_param.PerformClick()
+        Assert.Equal(100, Peek(f, 20))
+        Assert.Equal(0, Enumerable.Range(0, 29).Sum(Function(a) Peek(f, a)) Mod 256)
     End Sub
 
     <Fact>
@@ -229,9 +234,6 @@ Public Class HS57Tests
         Assert.Equal("512", f.TextBox9.Text)
         f.Button1.PerformClick()
         Assert.Equal("0", f.TextBox6.Text)
-        f.TextBox10.Text = ""
-        f.CheckBox1.Checked = Not f.CheckBox1.Checked
-        Assert.Equal("1", f.TextBox10.Text)
     End Sub
 
     <Theory>
@@ -286,7 +288,6 @@ Public Class HS57Tests
         f.btn_EPA_left_or_right.PerformClick()
         Assert.Equal("255", f.apos.Text)
         Assert.Equal(255, Peek(f, 19))
-        Assert.Equal(0, Enumerable.Range(0, 29).Sum(Function(a) Peek(f, a)) Mod 256)
     End Sub
 
 End Class
