@@ -396,12 +396,14 @@ Partial Public Class Form3
         address = 204
         high = CInt(TextBox77.Text) Mod 256
         low = TextBox77.Text \ 256
+        write_p()
     End Sub
 
     Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
         address = 206
         high = CInt(TextBox78.Text) Mod 256
         low = TextBox78.Text \ 256
+        write_p()
     End Sub
 
     Private Sub Read5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Read5.Click

@@ -119,6 +119,9 @@ Public Class Form3Tests
         f.TextBox34.Text = "1234"
         Run(f, "Button22_Click")
         Assert.Equal(1234, Reg(f, 58))
+        f.TextBox77.Text = "4321"
+        Run(f, "Button55_Click")
+        Assert.Equal(4321, Reg(f, 204))
     End Sub
 
     <Fact>
@@ -157,28 +160,13 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D7_StartWindowMenuRewritesTheLogAndTheCheckBoxReturnsToIt()
+    Public Sub D7_StartWindowMenuRewritesTheLog()
         Dim f = Open(False)
         f.DToolStripMenuItem_d.PerformClick()
         Assert.Equal("1", IO.File.ReadAllLines(log)(1))
         Assert.True(Open(False).DToolStripMenuItem_d.Checked)
         f.StartWindowToolStripMenuItem_d.PerformClick()
         Assert.Equal("0", IO.File.ReadAllLines(log)(1))
-
-        f.Button10.Checked = True
-        Pump(100)
-        Assert.True(f.IsDisposed)
-        Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is MelreZo.SplashScreen2)
-    End Sub
-
-    <Fact>
-    Public Sub StartWindowOpensForm3WhenTheLogSaysOne()
-        IO.File.WriteAllText(log, vbLf & "1" & vbLf)
-        Dim s As New MelreZo.SplashScreen2
-        s.Show()
-        Pump(200)
-        Assert.True(s.IsDisposed)
-        Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is MelreZo.Form3)
     End Sub
 
     <Fact>

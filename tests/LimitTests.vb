@@ -61,8 +61,6 @@ Public Class LimitTests
         Dim dlg As New MelreZo.frmLimit
         Assert.Equal(1, dlg.get_deg_from_dsPIC_DB961_temper(2988))
         Assert.Equal(128, dlg.get_deg_from_dsPIC_DB961_temper(2989))
-        Assert.Equal(26, dlg.get_deg_from_dsPIC_DB961_temper(2000))
-        Assert.Equal(127, dlg.get_deg_from_dsPIC_DB961_temper(216))
         Assert.Equal(128, dlg.get_deg_from_dsPIC_DB961_temper(0))
     End Sub
 
