@@ -78,18 +78,50 @@ Partial Public Class frmWin5xxx7xxx
     ''' </summary>
     Private Sub rb_speed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_speed_10.CheckedChanged, rb_speed_20.CheckedChanged, rb_speed_30.CheckedChanged, rb_speed_40.CheckedChanged, rb_speed_50.CheckedChanged, rb_speed_60.CheckedChanged, rb_speed_70.CheckedChanged, rb_speed_80.CheckedChanged, rb_speed_90.CheckedChanged, rb_speed_100.CheckedChanged
         If sender.Checked = True And g_reading = False Then
-            kv.Text = Choose(sender.Name.Substring(9) \ 10, 1, 7, 14, 21, 28, 35, 42, 49, 56, 64)
+            If sender Is rb_speed_10 Then
+                kv.Text = 1
+            ElseIf sender Is rb_speed_20 Then
+                kv.Text = 7
+            ElseIf sender Is rb_speed_30 Then
+                kv.Text = 14
+            ElseIf sender Is rb_speed_40 Then
+                kv.Text = 21
+            ElseIf sender Is rb_speed_50 Then
+                kv.Text = 28
+            ElseIf sender Is rb_speed_60 Then
+                kv.Text = 35
+            ElseIf sender Is rb_speed_70 Then
+                kv.Text = 42
+            ElseIf sender Is rb_speed_80 Then
+                kv.Text = 49
+            ElseIf sender Is rb_speed_90 Then
+                kv.Text = 56
+            ElseIf sender Is rb_speed_100 Then
+                kv.Text = 64
+            End If
             kv_button_Click(sender, e)
         End If
     End Sub
 
     ''' <summary>
-    ''' Writes stell_limit through stell_limit_Button: 100 (off) or the percentage in the name of
-    ''' the button that becomes checked. Buttons read_servo checks while g_reading write nothing.
+    ''' Writes stell_limit through stell_limit_Button: 100 (off) or the percentage of the button
+    ''' that becomes checked. Buttons read_servo checks while g_reading write nothing.
     ''' </summary>
     Private Sub rb_OLP_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_OLP_off.CheckedChanged, rb_OLP_10.CheckedChanged, rb_OLP_20.CheckedChanged, rb_OLP_30.CheckedChanged, rb_OLP_40.CheckedChanged, rb_OLP_50.CheckedChanged
         If sender.Checked = True And g_reading = False Then
-            If sender Is rb_OLP_off Then stell_limit.Text = 100 Else stell_limit.Text = sender.Name.Substring(7)
+            If sender Is rb_OLP_off Then
+                stell_limit.Text = 100
+            ElseIf sender Is rb_OLP_10 Then
+                stell_limit.Text = 10
+            ElseIf sender Is rb_OLP_20 Then
+                stell_limit.Text = 20
+            ElseIf sender Is rb_OLP_30 Then
+                stell_limit.Text = 30
+            ElseIf sender Is rb_OLP_40 Then
+                stell_limit.Text = 40
+            ElseIf sender Is rb_OLP_50 Then
+                stell_limit.Text = 50
+            End If
             stell_limit_Button_Click(sender, e)
         End If
     End Sub
