@@ -3,25 +3,14 @@
 ''' by the "Start Window setting" menu, skips it: 1 opens Form3 (D-SERIES), 3 frmWin5xxx7xxx (HS-5/7).
 ''' </summary>
 Public Class SplashScreen2
-    Inherits System.Windows.Forms.Form
-
-    Friend WithEvents btn_D_Series As New Button With {.Text = "D-SERIES", .Location = New Point(20, 20), .Size = New Size(120, 40)}
-    Friend WithEvents btn_HS_5_7 As New Button With {.Text = "HS-5/7", .Location = New Point(160, 20), .Size = New Size(120, 40)}
 
     Private Shared started As Boolean
-
-    Public Sub New()
-        Text = "MelreZo"
-        ClientSize = New Size(300, 80)
-        Controls.AddRange({btn_D_Series, btn_HS_5_7})
-    End Sub
 
     Private Sub SplashScreen2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only when the program starts, not when a window goes back to the start window.
         If started Then Exit Sub
         started = True
         Dim lines() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\dpc11.log")
-        If lines.Length < 2 Then Exit Sub
         If lines(1) = "1" Then
             btn_D_Series_Click(Nothing, Nothing)
         ElseIf lines(1) = "3" Then
