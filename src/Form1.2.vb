@@ -17,6 +17,7 @@ Partial Public Class Form1
         sp2 = AppDomain.CurrentDomain.BaseDirectory
         ' The second line of the log file, "0" to "3", picks which start-window menu item is
         ' checked. Any other value leaves all four unchanged.
+        Try
         RichTextBox3.LoadFile(sp2 & "\dpc11.log", RichTextBoxStreamType.PlainText)
 
         ' setting up the start window.
@@ -45,13 +46,17 @@ Partial Public Class Form1
             HS57ToolStripMenuItem.Checked = True
 
         End If
+        Catch ex As Exception
+        End Try
         ' setting up the start window ends.
 
         ' checking ports. making connection to the servo.
         Call SI_GetNumDevices(gNumDevices)
-        Call SI_GetProductString(gNumDevices - 1, buf4(0), 0)
         If gNumDevices > 0 Then
+            Panel1.BackColor = Color.Red 'change the activated portno color
             For a = 0 To gNumDevices - 1
+                Call SI_GetProductString(a, buf4(0), 0)
+                sbuf(10) = ""
                 For i = 0 To 35
                     sbuf(10) = sbuf(10) & Chr(buf4(i))
 
@@ -66,7 +71,7 @@ Partial Public Class Form1
                         Call SI_FlushBuffers(gHandle, 1, 1) 'fush the port
                         Call SI_SetBaudRate(gHandle, 19200) ' change the port baurd.
                         Call SI_SetFlowControl(gHandle, 0, 0, 0, 0, 0, 0) 'setting the flowcontrol
-                    Else
+                    ElseIf Panel1.BackColor <> Color.Green Then
                         Panel1.BackColor = Color.Red 'change the activated portno color
                     End If
                 Next i
@@ -262,6 +267,7 @@ Partial Public Class Form1
             End If
         Else
             Timer1.Stop()
+            Timer4.Stop()
         End If
     End Sub
 
