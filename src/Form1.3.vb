@@ -69,6 +69,10 @@ Partial Public Class Form1
                 Else
                     aneg.Text = 255
                     Label6.Text = 255
+                    cmd = &H62
+                    address = 20
+                    data = CInt(aneg.Text)
+                    buf5(address) = data
                     read_write_eep()
                     If CDbl(Verdion_value.Text) > 30 Then
                         Manual.Minimum = -23.4375 * (CDbl(aneg.Text) / 2) + ioffset_M
@@ -141,6 +145,10 @@ Partial Public Class Form1
                 Else
                     apos.Text = 255
                     Label5.Text = 255
+                    cmd = &H62
+                    address = 19
+                    data = CInt(apos.Text)
+                    buf5(address) = data
                     read_write_eep()
                     If CDbl(Verdion_value.Text) > 30 Then
                         Manual.Maximum = 23.4375 * (CDbl(apos.Text) / 2) + ioffset_M
