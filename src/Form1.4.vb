@@ -505,7 +505,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
-        BR = New BinaryReader(File.Open(OpenFileDialog1.FileName, FileMode.Open))
+        BR = New BinaryReader(File.Open(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read))
         pos = 0
         length = BR.BaseStream.Length
 
