@@ -291,8 +291,9 @@ Partial Public Class Form3
             text_p += "data" & f & "=" & return_p(f) & "  /  file" & f & "=" & bub(f) & vbCr
         Next
         RichTextBox7.Text = text_p
-        ' Stops at the first mismatch. With a length of 0 the loop never runs, and ok10 keeps
-        ' whatever text it had before.
+        ' Stops at the first mismatch. ok10 is cleared first, so with a length of 0 the loop never
+        ' runs and the result is not OK.
+        ok10.Text = ""
         For f = 0 To TextBox94.Text - 1 Step 1
             If (return_p(f) = bub(f)) Then
                 ok10.Text = "OK"
@@ -324,7 +325,7 @@ Partial Public Class Form3
         ffd.Text = OpenFileDialog2.FileName
         ' Reads the whole file into bub one byte at a time, so bub must be at least as long as the
         ' file.
-        BR = New BinaryReader(File.Open(OpenFileDialog2.FileName, FileMode.Open))
+        BR = New BinaryReader(File.Open(OpenFileDialog2.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
         Dim c As Integer
         Dim a As Integer = 0
         c = BR.BaseStream.Length
@@ -614,6 +615,7 @@ Partial Public Class Form3
         address = 100
         high = HScrollBar3.Value Mod 256
         low = HScrollBar3.Value \ 256
+        write_p()
         address = 112
         high = 255
         low = 255
