@@ -139,6 +139,7 @@ Partial Public Class Form3
         Dim bi As Integer
         ' BR is a form field and is released only by the Close call after the loop.
         BR = New BinaryReader(File.OpenRead(OpenFileDialog3.FileName))
+        Try
         bi = 0
 
         ' The stream length is narrowed to Integer here.
@@ -155,7 +156,9 @@ Partial Public Class Form3
                 bufRP(bi / 2 - 0.5) = bufbn(bi - 1) + bufbn(bi) * &H100
             End If
         Next
-        BR.Close()
+        Finally
+            BR.Close()
+        End Try
     End Sub
 
     Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
