@@ -6,7 +6,6 @@ Partial Public Class Form3
     Sub Conn()
 
         ' sv stays True on every early Exit Sub; only reaching the end sets it back to False.
-        cntt = 0
         sv = True
 
         ProgressBar6.Value = 0
@@ -24,7 +23,6 @@ Partial Public Class Form3
             If respons.Text > 2 Then
                 cntt = cntt + 1
                 Connect.Checked = False
-                Exit Sub
             Else
 
             End If
