@@ -658,8 +658,6 @@ Partial Public Class Form3
                 GroupBox9.Enabled = True
                 GroupBox11.Enabled = True
 
-                GroupBox12.Enabled = True
-
                 GroupBox10.Enabled = True
                 If CInt(TextBox39.Text) > 35 Then
                     GroupBox12.Enabled = True
@@ -683,13 +681,9 @@ Partial Public Class Form3
                 GroupBox11.Enabled = False
 
                 GroupBox10.Enabled = False
-                If CInt(TextBox39.Text) < 35 Then
-                    GroupBox12.Enabled = False
-                End If
+                GroupBox12.Enabled = False
                 GroupBox10.Enabled = False
-                If RadioButton22.Checked = False Then
-                    GroupBox13.Enabled = False
-                End If
+                GroupBox13.Enabled = False
             End If
         End If
     End Sub
@@ -798,6 +792,7 @@ Partial Public Class Form3
                 Conn()
                 sv = False
 
+                lp = 0
                 Exit Do
             ElseIf lp > 5 Then
                 MessageBox.Show("Please check the servo connections!!", "Message")
