@@ -12,7 +12,7 @@ Partial Public Class Form3
             address = 50
             read_return()
             If ok = "OK" Then
-                If CInt(TextBox2.Text) <= ComboBox1.MaxLength Then
+                If CInt(TextBox2.Text) < ComboBox1.Items.Count Then
                     ' The read ID is used as an item index, so item n of ComboBox1 must be the
                     ' entry for ID n.
                     ComboBox1.Text = ComboBox1.Items(TextBox2.Text).ToString()
@@ -27,8 +27,8 @@ Partial Public Class Form3
             address = 52
             read_return()
             If ok = "OK" Then
-                If ComboBox2.SelectedIndex <= ComboBox2.MaxLength Then
-                    ComboBox2.Text = ComboBox2.Items(ComboBox2.SelectedIndex)
+                If CInt(TextBox2.Text) < ComboBox2.Items.Count Then
+                    ComboBox2.Text = ComboBox2.Items(CInt(TextBox2.Text))
                 End If
             Else
             End If
@@ -549,10 +549,10 @@ Partial Public Class Form3
             address = 14                   'hex 000E
             read_return()
             If ok = "OK" Then
-                ' Readings above 4096 are shown as negative by subtracting 65535. For example,
-                ' 65500 shows -35 and the bar gets 35.
+                ' Readings above 4096 are shown as negative by subtracting 65536. For example,
+                ' 65500 shows -36 and the bar gets 36.
                 If 4096 < TextBox2.Text Then
-                    TextBox16.Text = TextBox2.Text - 65535
+                    TextBox16.Text = TextBox2.Text - 65536
 
                     ProgressBar2.Value = System.Math.Abs(CInt(TextBox16.Text))
 
@@ -598,7 +598,7 @@ Partial Public Class Form3
                     ' The range check uses the raw reading, while the box shows it divided by 100.
                     ' For example, 1234 shows 12.34.
                     TextBox14.Text = TextBox2.Text / 100
-                    ProgressBar4.Value = CInt(TextBox14.Text) / 100
+                    ProgressBar4.Value = CInt(TextBox2.Text)
                 End If
 
 
@@ -660,7 +660,8 @@ Partial Public Class Form3
         m = TextBox18.Text
 
         ' Decodes from the highest bit down, removing each bit it finds with Mod. Bits 0x40 and
-        ' 0x80 have no checkbox. For example, 0x2005 checks CheckBox14, CheckBox3 and CheckBox1.
+        ' 0x80 have no checkbox and are dropped before bit 0x20 is tested. For example, 0x2005
+        ' checks CheckBox14, CheckBox3 and CheckBox1.
         If m \ &H2000 >= 1 Then
             m = m Mod &H2000
             Dialog2.CheckBox14.Checked = True
@@ -691,6 +692,7 @@ Partial Public Class Form3
             Dialog2.CheckBox9.Checked = True
         End If
 
+        m = m Mod &H40
         If m \ &H20 >= 1 Then
             m = m Mod &H20
             Dialog2.CheckBox6.Checked = True
@@ -722,6 +724,7 @@ Partial Public Class Form3
         End If
 
         Dialog2.ShowDialog()
+        Dialog2.Dispose()
     End Sub
 
     Private Sub Read2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Read2.CheckedChanged
@@ -774,8 +777,10 @@ Partial Public Class Form3
         If CheckBox18.Checked Then
             Panel2.Visible = True
             sm = TextBox36.Text
-            ' This test uses = 1, so any value above 3 sets neither box. Decoding only ever checks
-            ' boxes and never clears them.
+            ' This test uses = 1, so any value above 3 sets neither box. Both boxes are cleared
+            ' before decoding.
+            CheckBox86.Checked = False
+            CheckBox83.Checked = False
             If sm \ &H2 = 1 Then
                 sm = sm Mod &H2
                 CheckBox86.Checked = True
@@ -833,35 +838,39 @@ Partial Public Class Form3
         If CheckBox17.Checked Then
             Panel3.Visible = True
             sm = TextBox33.Text
-            ' Only bits 0x8000, 0x8, 0x2 and 0x1 map to checkboxes. As with CheckBox18, decoding
-            ' sets boxes but never clears them.
-            If sm \ &H8000 >= 1 Then
+            ' Only bits 0x8000, 0x8, 0x2 and 0x1 map to checkboxes. As with CheckBox18, the boxes
+            ' are cleared before decoding.
+            CheckBox112.Checked = False
+            CheckBox103.Checked = False
+            CheckBox102.Checked = False
+            CheckBox99.Checked = False
+            If (sm \ &H8000) Mod 2 = 1 Then
                 sm = sm Mod &H8000
                 CheckBox112.Checked = True
             End If
 
-            If sm \ &H8 >= 1 Then
+            If (sm \ &H8) Mod 2 = 1 Then
                 sm = sm Mod &H8
                 CheckBox103.Checked = True
             End If
 
-            If sm \ &H2 >= 1 Then
+            If (sm \ &H2) Mod 2 = 1 Then
                 sm = sm Mod &H2
                 CheckBox102.Checked = True
             End If
 
-            If sm \ &H1 = 1 Then
+            If (sm \ &H1) Mod 2 = 1 Then
                 sm = sm Mod &H1
                 CheckBox99.Checked = True
             End If
 
         Else
             ' For example, CheckBox99, CheckBox103 and CheckBox112 give 1 + 8 + 32768 = 32777,
-            ' sent as high 9 and low 128.
+            ' sent as high 9 and low 128. Bits with no checkbox are kept from TextBox33.
             If CheckBox99.Checked Then
-                sm = 1
+                sm = (CInt(TextBox33.Text) And Not &H800B) + 1
             Else
-                sm = 0
+                sm = CInt(TextBox33.Text) And Not &H800B
             End If
 
             If CheckBox102.Checked Then
