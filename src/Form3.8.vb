@@ -433,12 +433,15 @@ Partial Public Class Form3
     Sub HNC()
         address = 176
         Call read_return()
+        If ok <> "OK" Then Exit Sub
         TextBox69.Text = TextBox2.Text
         address = 178
         Call read_return()
+        If ok <> "OK" Then Exit Sub
         TextBox70.Text = TextBox2.Text
         address = 194
         Call read_return()
+        If ok <> "OK" Then Exit Sub
         TextBox79.Text = TextBox2.Text
         address = 12
         Call read_return()
