@@ -166,16 +166,16 @@ Public Class frmLimit
 
         ' 横面方向に検索
         ' Small to Big
-        For i As Integer = 128 To 1 Step -1
-            ' Index 0 is never returned. A reading above DB961_TEMP(1), such as 3024, ends at 128,
-            ' and so does a reading of 0 or less.
+        For i As Integer = 128 To 0 Step -1
+            ' A reading above DB961_TEMP(1), such as 3024, gives 0, and so does one above
+            ' DB961_TEMP(0). A reading of 0 or less gives 128.
             If v <= DB961_TEMP(i) Then
                 Return i
             End If
         Next
 
 
-        Return 128
+        Return 0
     End Function
 
     Public Sub proc_dsPIC_DB961(ByVal f_load As Boolean)

@@ -60,7 +60,7 @@ Public Class LimitTests
     Public Sub TemperatureTable_Edges()
         Dim dlg As New MelreZo.frmLimit
         Assert.Equal(1, dlg.get_deg_from_dsPIC_DB961_temper(2988))
-        Assert.Equal(128, dlg.get_deg_from_dsPIC_DB961_temper(2989))
+        Assert.Equal(0, dlg.get_deg_from_dsPIC_DB961_temper(2989))
         Assert.Equal(128, dlg.get_deg_from_dsPIC_DB961_temper(0))
     End Sub
 
