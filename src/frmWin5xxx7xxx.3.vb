@@ -584,7 +584,7 @@ Partial Public Class frmWin5xxx7xxx
         If (Verdion_value.Text = 22) Then
             GroupBox16.Enabled = False
         Else
-            GroupBox16.Enabled = False
+            GroupBox16.Enabled = True
         End If
         g_reading = False
 
