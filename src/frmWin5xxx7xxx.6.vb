@@ -142,42 +142,42 @@ Partial Public Class frmWin5xxx7xxx
                             data = CInt(ioffset.Text * 4) Mod 256 '書き込むデータ。
                             buf5(address) = data '書き込むデータをEEPロムの指定アドレスに設定する。
                             read_write_eep() '書き込みをEEPロム上に設定する。
-                        ElseIf CheckBox1.Checked = False And (Verdion_value.Text = 22 Or Verdion_value.Text = 24) Then
-                            mamm = (ioffset_M / 256 * (apos.Text / 1)) + 6000
-                            Manual.Maximum = (mamm - ioffset_M) / 1500 * 600 + 6000
-
-                            mimm = ((ioffset_M - (3000 * 4)) / 256 * (aneg.Text / 1)) + 6000
-                            Manual.Minimum = 6000 - (ioffset_M - mimm) / 1500 * 600
-                            Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
-                            TextBox10.Text = 20
-                        ElseIf Verdion_value.Text > 22 Then
-                            mamm = (ioffset_M / 256 * (apos.Text / 1)) + 6000
-                            Manual.Maximum = (mamm - ioffset_M) / 750 * 670 + 6000
-
-                            mimm = ((ioffset_M - (3000 * 4)) / 256 * (aneg.Text / 1)) + 6000
-                            Manual.Minimum = 6000 - (ioffset_M - mimm) / 750 * 670
-                            Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
-                            TextBox10.Text = 30
-                        Else
-                            Manual.Maximum = 8400
-                            Manual.Minimum = 3600
-                            Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
-                            TextBox10.Text = 40
                         End If
-                        ' Addresses 150 and 151 are written here only when the version value
-                        ' exceeds 30. The Normal branch writes them in every case.
-                        cmd = 100 '対象のオブジェクトを指定する。
-                        address = 150 '書き込むデータが保存されているアドレス。
-                        data = apos.Text '書き込むデータ。
-                        buf5(address) = data '書き込むデータをEEPロムの指定アドレスに設定する。
-                        read_write_eep() '書き込みをEEPロム上に設定する。
+                    ElseIf CheckBox1.Checked = False And (Verdion_value.Text = 22 Or Verdion_value.Text = 24) Then
+                        mamm = (ioffset_M / 256 * (apos.Text / 1)) + 6000
+                        Manual.Maximum = (mamm - ioffset_M) / 1500 * 600 + 6000
 
-                        cmd = 100 '対象のオブジェクトを指定する。
-                        address = 151 '書き込むデータが保存されているアドレス。
-                        data = aneg.Text '書き込むデータ。
-                        buf5(address) = data '書き込むデータをEEPロムの指定アドレスに設定する。
-                        read_write_eep() '書き込みをEEPロム上に設定する。
+                        mimm = ((ioffset_M - (3000 * 4)) / 256 * (aneg.Text / 1)) + 6000
+                        Manual.Minimum = 6000 - (ioffset_M - mimm) / 1500 * 600
+                        Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
+                        TextBox10.Text = 20
+                    ElseIf Verdion_value.Text > 22 Then
+                        mamm = (ioffset_M / 256 * (apos.Text / 1)) + 6000
+                        Manual.Maximum = (mamm - ioffset_M) / 750 * 670 + 6000
+
+                        mimm = ((ioffset_M - (3000 * 4)) / 256 * (aneg.Text / 1)) + 6000
+                        Manual.Minimum = 6000 - (ioffset_M - mimm) / 750 * 670
+                        Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
+                        TextBox10.Text = 30
+                    Else
+                        Manual.Maximum = 8400
+                        Manual.Minimum = 3600
+                        Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
+                        TextBox10.Text = 40
                     End If
+                    ' Addresses 150 and 151 are written in every case, as in the Normal
+                    ' branch.
+                    cmd = 100 '対象のオブジェクトを指定する。
+                    address = 150 '書き込むデータが保存されているアドレス。
+                    data = apos.Text '書き込むデータ。
+                    buf5(address) = data '書き込むデータをEEPロムの指定アドレスに設定する。
+                    read_write_eep() '書き込みをEEPロム上に設定する。
+
+                    cmd = 100 '対象のオブジェクトを指定する。
+                    address = 151 '書き込むデータが保存されているアドレス。
+                    data = aneg.Text '書き込むデータ。
+                    buf5(address) = data '書き込むデータをEEPロムの指定アドレスに設定する。
+                    read_write_eep() '書き込みをEEPロム上に設定する。
 
                 Else
                     High_re.Text = "Normal"
