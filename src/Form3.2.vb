@@ -74,8 +74,9 @@ Partial Public Class Form3
         sp2 = AppDomain.CurrentDomain.BaseDirectory
 
         ' The second line of dpc11.log picks which menu item is checked. Values 0 to 3 are
-        ' handled, and any other value leaves the checks unchanged. The file must have at least
-        ' two lines.
+        ' handled, and any other value leaves the checks unchanged, as does a missing file or one
+        ' with fewer than two lines.
+        Try
         RichTextBox3.Lines = IO.File.ReadAllLines(sp2 & "\dpc11.log")
         If RichTextBox3.Lines(1) = "0" Then
             StartWindowToolStripMenuItem_d.Checked = True
@@ -98,6 +99,8 @@ Partial Public Class Form3
             HSB9XXXToolStripMenuItem_d.Checked = False
             HS57ToolStripMenuItem_d.Checked = True
         End If
+        Catch ex As Exception
+        End Try
 
 
         SI_GetNumDevices(gNumDevices)
@@ -110,7 +113,6 @@ Partial Public Class Form3
 
         ' start_open is False on first load, so the device is opened here and not in Connect.
         If start_open = False Then
-            SI_GetProductString(gNumDevices - 1, buf4(0), 0)
             SI_SetTimeouts(1000, 1000)
             SI_Open(cNumDevices, gHandle)
             SI_SetBaudRate(gHandle, 115200)
@@ -120,9 +122,11 @@ Partial Public Class Form3
 
         If gNumDevices > 0 Then
             For a = 0 To gNumDevices - 1
+                SI_GetProductString(a, buf4(0), 0)
+                sbuf(10) = ""
                 For i = 0 To 38
-                    ' The text is compared after each added character. Panel1 and Connect show
-                    ' only the result of the last comparison.
+                    ' The text is compared after each added character. Once a device matches,
+                    ' Panel1 stays green and Connect enabled.
                     sbuf(10) = sbuf(10) & Chr(buf4(i))
 
 
@@ -131,7 +135,7 @@ Partial Public Class Form3
                         TextBox1.Text = CStr(a)
                         Panel1.BackColor = Color.Green
                         Connect.Enabled = True
-                    Else
+                    ElseIf Panel1.BackColor <> Color.Green Then
                         Panel1.BackColor = Color.Red
                         Connect.Enabled = False
                     End If

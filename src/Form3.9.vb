@@ -506,11 +506,11 @@ Partial Public Class Form3
     End Sub
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         SI_GetNumDevices(gNumDevices)
-        SI_GetProductString(gNumDevices - 1, buf4(0), 0)
-        sbuf(10) = ""
         ' The device list is polled on each tick. When it is empty, the adapter counts as gone.
         If gNumDevices > 0 Then
             For a = 0 To gNumDevices - 1 Step 1
+                SI_GetProductString(a, buf4(0), 0)
+                sbuf(10) = ""
                 For i = 0 To 38 Step 1
                     sbuf(10) += Chr(buf4(i))
                     If (sbuf(10) = "valdania_bl_servo_interface_model_#_001") Then

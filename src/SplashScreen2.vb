@@ -10,10 +10,15 @@ Public Class SplashScreen2
         ' Only when the program starts, not when a window goes back to the start window.
         If started Then Exit Sub
         started = True
-        Dim lines() As String = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\dpc11.log")
-        If lines(1) = "1" Then
+        ' A missing log, or one with fewer than two lines, shows the start window.
+        Dim line As String = ""
+        Try
+            line = IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\dpc11.log")(1)
+        Catch ex As Exception
+        End Try
+        If line = "1" Then
             btn_D_Series_Click(Nothing, Nothing)
-        ElseIf lines(1) = "3" Then
+        ElseIf line = "3" Then
             btn_HS_5_7_Click(Nothing, Nothing)
         End If
     End Sub

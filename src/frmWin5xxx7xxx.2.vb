@@ -20,6 +20,7 @@ Partial Public Class frmWin5xxx7xxx
         ' The second line of the log file, "0" to "3", picks which start-window menu item is
         ' checked. Any other value leaves all four unchanged. ReadAllLines also splits the
         ' CR-only file the menus write, which RichTextBox under Mono reads as one line.
+        Try
         RichTextBox3.Lines = IO.File.ReadAllLines(sp2 & "\dpc11.log")
 
         ' setting up the start window.
@@ -48,13 +49,16 @@ Partial Public Class frmWin5xxx7xxx
             HS57ToolStripMenuItem.Checked = True
 
         End If
+        Catch ex As Exception
+        End Try
         ' setting up the start window ends.
 
         ' checking ports. making connection to the servo.
         Call SI_GetNumDevices(gNumDevices)
-        Call SI_GetProductString(gNumDevices - 1, buf4(0), 0)
         If gNumDevices > 0 Then
             For a = 0 To gNumDevices - 1
+                Call SI_GetProductString(a, buf4(0), 0)
+                sbuf(10) = ""
                 For i = 0 To 38
                     sbuf(10) = sbuf(10) & Chr(buf4(i))
 
@@ -69,7 +73,7 @@ Partial Public Class frmWin5xxx7xxx
                         Call SI_FlushBuffers(gHandle, 1, 1) 'fush the port
                         Call SI_SetBaudRate(gHandle, 19200) ' change the port baurd.
                         Call SI_SetFlowControl(gHandle, 0, 0, 0, 0, 0, 0) 'setting the flowcontrol
-                    Else
+                    ElseIf panel_interface_connection.BackColor <> Color.Green Then
                         panel_interface_connection.BackColor = Color.Red 'change the activated portno color
                     End If
                 Next i
@@ -296,6 +300,7 @@ Partial Public Class frmWin5xxx7xxx
             End If
         Else
             Timer1.Stop()
+            Timer4.Stop()
         End If
     End Sub
 

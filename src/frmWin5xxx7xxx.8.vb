@@ -378,17 +378,17 @@ Partial Public Class frmWin5xxx7xxx
     End Sub
 
     ''' <summary>
-    ''' Polls for the interface. Only the product string of the last device index is fetched.
-    ''' buf4(0) to buf4(38) are appended to sbuf(10) one character at a time.
+    ''' Polls for the interface. Each device's product string is fetched in turn, and buf4(0) to
+    ''' buf4(38) are appended to sbuf(10) one character at a time.
     ''' </summary>
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
         Call SI_GetNumDevices(gNumDevices)
-        Call SI_GetProductString(gNumDevices - 1, buf4(0), 0)
-        sbuf(10) = ""
 
         If (gNumDevices > 0) Then
 
             For a = 0 To gNumDevices - 1
+                Call SI_GetProductString(a, buf4(0), 0)
+                sbuf(10) = ""
 
                 For i = 0 To 38
 
