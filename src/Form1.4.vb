@@ -506,6 +506,7 @@ Partial Public Class Form1
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
         BR = New BinaryReader(File.Open(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read))
+        Try
         pos = 0
         length = BR.BaseStream.Length
 
@@ -515,7 +516,9 @@ Partial Public Class Form1
             buf5(pos) = BR.ReadByte()
             pos += 1
         Loop
-        BR.Close()
+        Finally
+            BR.Close()
+        End Try
 
         kp_min.Text = buf5(0)
         kp_max.Text = buf5(1)

@@ -326,6 +326,7 @@ Partial Public Class Form3
         ' Reads the whole file into bub one byte at a time, so bub must be at least as long as the
         ' file.
         BR = New BinaryReader(File.Open(OpenFileDialog2.FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+        Try
         Dim c As Integer
         Dim a As Integer = 0
         c = BR.BaseStream.Length
@@ -335,7 +336,9 @@ Partial Public Class Form3
             bub(a) = b
             a += 1
         End While
-        BR.Close()
+        Finally
+            BR.Close()
+        End Try
 
     End Sub
     Private Sub CheckBox99_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)

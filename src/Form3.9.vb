@@ -371,6 +371,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         BR = New System.IO.BinaryReader(System.IO.File.OpenRead(OpenFileDialog1.FileName))
+        Try
         Dim i As Integer = 0
         length = BR.BaseStream.Length
 
@@ -496,7 +497,9 @@ Partial Public Class Form3
         TextBox105.Text = bufRP(76)
         TextBox106.Text = bufRP(77)
         TextBox107.Text = bufRP(78)
-        BR.Close()
+        Finally
+            BR.Close()
+        End Try
         ' Timer7 starts only after every control has been filled, because open_para reads from
         ' those controls.
         Timer7.Start()

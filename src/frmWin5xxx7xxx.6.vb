@@ -504,7 +504,8 @@ Partial Public Class frmWin5xxx7xxx
     End Sub
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        BR = New System.IO.BinaryReader(System.IO.File.Open(OpenFileDialog1.FileName, System.IO.FileMode.Open))
+        BR = New System.IO.BinaryReader(System.IO.File.Open(OpenFileDialog1.FileName, System.IO.FileMode.Open, System.IO.FileAccess.Read))
+        Try
         pos = 0
         length = BR.BaseStream.Length
         ' The whole file is copied into buf5 from index 0. A file shorter than 37 bytes leaves the
@@ -513,7 +514,9 @@ Partial Public Class frmWin5xxx7xxx
             buf5(pos) = BR.ReadByte()
             pos += 1
         End While
-        BR.Close()
+        Finally
+            BR.Close()
+        End Try
         kp_min.Text = buf5(0)
         kp_max.Text = buf5(1)
         kpj.Text = buf5(2)
