@@ -132,45 +132,45 @@ Partial Public Class Form1
                             buf5(address) = Convert.ToByte(data)
                             Call read_write_eep()
 
-                        ElseIf CheckBox1.Checked = False And (Verdion_value.Text = 22 Or Verdion_value.Text = 24) Then
-
-                            mamm = (ioffset_M / 256 * (apos.Text / 1) + 6000)
-                            Manual.Maximum = (mamm - ioffset_M) / 1500 * 600 + 6000
-                            mimm = ((ioffset_M - 12000) / 256 * (aneg.Text / 1) + 6000)
-                            ' Centres Manual.Value between the new limits.
-                            Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
-                            TextBox10.Text = 20
-
-                        ElseIf Verdion_value.Text > 22 Then
-
-                            mamm = (ioffset_M / 256 * (apos.Text / 1) + 6000)
-                            Manual.Maximum = (mamm - ioffset_M) / 750 * 670 + 6000
-                            mimm = ((ioffset_M - 12000) / 256 * (aneg.Text / 1) + 6000)
-                            Manual.Minimum = (6000 - (ioffset_M - mimm) / 750 * 670)
-                            Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
-                            TextBox10.Text = 30
-
-                        Else
-
-                            ' Fixed fallback range, centred on 6000.
-                            Manual.Maximum = 8400
-                            Manual.Minimum = 3600
-                            Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
-                            TextBox10.Text = 40
-
                         End If
+                    ElseIf CheckBox1.Checked = False And (Verdion_value.Text = 22 Or Verdion_value.Text = 24) Then
 
-                        cmd = &H64
-                        address = 150
-                        data = apos.Text
-                        buf5(address) = Convert.ToByte(data)
-                        Call read_write_eep()
-                        cmd = &H64
-                        address = 151
-                        data = aneg.Text
-                        buf5(address) = Convert.ToByte(data)
-                        Call read_write_eep()
+                        mamm = (ioffset_M / 256 * (apos.Text / 1) + 6000)
+                        Manual.Maximum = (mamm - ioffset_M) / 1500 * 600 + 6000
+                        mimm = ((ioffset_M - 12000) / 256 * (aneg.Text / 1) + 6000)
+                        ' Centres Manual.Value between the new limits.
+                        Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
+                        TextBox10.Text = 20
+
+                    ElseIf Verdion_value.Text > 22 Then
+
+                        mamm = (ioffset_M / 256 * (apos.Text / 1) + 6000)
+                        Manual.Maximum = (mamm - ioffset_M) / 750 * 670 + 6000
+                        mimm = ((ioffset_M - 12000) / 256 * (aneg.Text / 1) + 6000)
+                        Manual.Minimum = (6000 - (ioffset_M - mimm) / 750 * 670)
+                        Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
+                        TextBox10.Text = 30
+
+                    Else
+
+                        ' Fixed fallback range, centred on 6000.
+                        Manual.Maximum = 8400
+                        Manual.Minimum = 3600
+                        Manual.Value = (Manual.Maximum - Manual.Minimum) / 2 + Manual.Minimum
+                        TextBox10.Text = 40
+
                     End If
+
+                    cmd = &H64
+                    address = 150
+                    data = apos.Text
+                    buf5(address) = Convert.ToByte(data)
+                    Call read_write_eep()
+                    cmd = &H64
+                    address = 151
+                    data = aneg.Text
+                    buf5(address) = Convert.ToByte(data)
+                    Call read_write_eep()
 
                 Else
 
