@@ -121,8 +121,8 @@ Partial Public Class Form3
         RichTextBox8.Text = RichTextBox8.Text & "Vabration Check Max No      = " & Str(bufRP(74)) & vbCr
         RichTextBox8.Text = RichTextBox8.Text & "Vib PWM In Deadband         = " & Str(bufRP(75)) & vbCr
         RichTextBox8.Text = RichTextBox8.Text & "Vib PWM In Good No          = " & Str(bufRP(76)) & vbCr
-        RichTextBox8.Text = RichTextBox8.Text & "P-gain                      = " & Str(bufRP(77)) & vbCr
-        RichTextBox8.Text = RichTextBox8.Text & "D-gain                      = " & Str(bufRP(78)) & vbCr
+        RichTextBox8.Text = RichTextBox8.Text & "P-gain                      = " & Str(bufRP(78)) & vbCr
+        RichTextBox8.Text = RichTextBox8.Text & "D-gain                      = " & Str(bufRP(77)) & vbCr
 
         With SaveFileDialog2
             .InitialDirectory = sp & "\DPC-11\D_Series"

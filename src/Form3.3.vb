@@ -254,8 +254,8 @@ Partial Public Class Form3
 
         If ok = "OK" Then
             ' The read value is used as an index into ComboBox1.Items, so it must be below the
-            ' item count, not just 255 or less.
-            If CInt(TextBox2.Text) <= 255 Then
+            ' item count.
+            If CInt(TextBox2.Text) < ComboBox1.Items.Count Then
                 ComboBox1.Text = ComboBox1.Items.Item(TextBox2.Text).ToString()
                 ComboBox3.Text = ComboBox1.Text
             End If

@@ -574,8 +574,8 @@ Partial Public Class Form3
                 If 4096 < TextBox2.Text Then
 
                     ' Unlike the block above, this text box keeps only the size. For example,
-                    ' 65500 shows 35, and that unsigned text is what gets logged to RichTextBox5.
-                    TextBox15.Text = Math.Abs(CInt(TextBox2.Text - 65535))
+                    ' 65500 shows 36, and that unsigned text is what gets logged to RichTextBox5.
+                    TextBox15.Text = Math.Abs(CInt(TextBox2.Text - 65536))
                     ProgressBar3.Value = Math.Abs(CInt(TextBox15.Text))
                 Else
                     TextBox15.Text = TextBox2.Text
