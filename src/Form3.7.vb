@@ -15,12 +15,24 @@ Partial Public Class Form3
             ' the next test, so the order must stay descending. For example, 8197 checks the 8192
             ' box and leaves 5, then checks the boxes for 4 and 1.
             sm = TextBox32.Text
-            ' For non-negative values, sm / 8192 >= 1 is the same test as sm >= 8192. Mod 8192
-            ' then keeps only the lower part, so 16385 ends as 1 with the 8192 box checked.
+            ' The boxes are cleared before decoding, and bits 16384, 32768, 128 and 64, which have
+            ' no box, are dropped before the box below them is tested. For non-negative values,
+            ' sm / 8192 >= 1 is then the same test as bit 8192 being set.
+            CheckBox114.Checked = False
+            CheckBox116.Checked = False
+            CheckBox122.Checked = False
+            CheckBox126.Checked = False
+            CheckBox125.Checked = False
+            CheckBox121.Checked = False
+            CheckBox127.Checked = False
+            CheckBox117.Checked = False
+            CheckBox119.Checked = False
+            CheckBox129.Checked = False
+            CheckBox118.Checked = False
+            CheckBox115.Checked = False
+            sm = sm Mod 16384
             If sm / 8192 >= 1 Then
                 sm = sm Mod 8192
-                ' Boxes are only ever set here, never cleared, so a box left checked from earlier
-                ' stays checked whatever the text holds.
                 CheckBox114.Checked = True
             End If
             If sm / 4096 >= 1 Then
@@ -43,6 +55,7 @@ Partial Public Class Form3
                 sm = sm Mod 256
                 CheckBox121.Checked = True
             End If
+            sm = sm Mod 64
             If sm / 32 >= 1 Then
                 sm = sm Mod 32
                 CheckBox127.Checked = True
@@ -68,8 +81,10 @@ Partial Public Class Form3
                 CheckBox115.Checked = True
             End If
         Else
+            ' Bits with no box are kept from TextBox32.
+            sm = CInt(TextBox32.Text) And Not &H3F3F
             If CheckBox114.Checked = True Then
-                sm = 8192
+                sm = sm + 8192
             End If
             If CheckBox116.Checked = True Then
                 sm = sm + 4096
@@ -126,7 +141,10 @@ Partial Public Class Form3
             sm = TextBox31.Text
             ' Only 0 to 3 map onto the boxes. sm \ 2 = 1 holds just for 2 and 3, and the second
             ' test holds just when 1 is left, so 3 checks both boxes, 2 checks CheckBox134 and 1
-            ' checks CheckBox131. A value of 4 or more checks neither.
+            ' checks CheckBox131. A value of 4 or more checks neither. Both boxes are cleared
+            ' first.
+            CheckBox134.Checked = False
+            CheckBox131.Checked = False
             If sm \ 2 = 1 Then
                 sm = sm Mod 2
                 CheckBox134.Checked = True
