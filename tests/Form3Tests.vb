@@ -77,6 +77,9 @@ Public Class Form3Tests
         Assert.Equal(50, Reg(f, 156))
         f.CheckBox169.Checked = True
         Assert.Equal(0, Reg(f, 76))
+        Run(f, "Button73_Click")
+        Run(f, "Button71_Click_1")
+        Assert.Equal(1843, Reg(f, 100))
     End Sub
 
     <Fact>
@@ -128,9 +131,14 @@ Public Class Form3Tests
     Public Sub D5_ExportsWriteTextReports()
         Dim f = Open()
         Dim report = IO.Path.Combine(tmp, "d5.txt")
+        f.TextBox107.Text = "11"
+        Run(f, "Button93_Click")
+        f.TextBox106.Text = "22"
+        Run(f, "Button92_Click")
         PickFile(f, f.SaveFileDialog2, "SaveFileDialog2_FileOk", report)
         Run(f, "Parameter_export_bt_Click")
         Assert.Contains("Serial No Sub               =  12045", IO.File.ReadAllText(report))
+        Assert.Contains("P-gain                      =  11", IO.File.ReadAllText(report))
 
         Dim hdp = IO.Path.Combine(tmp, "d5.HDP")
         Dim bytes(161) As Byte
@@ -157,6 +165,12 @@ Public Class Form3Tests
         Run(f, "spet2_Click")
         Assert.Equal("success !!", f.ssd.Text)
         Assert.Contains("data39=24  /  file39=24", f.RichTextBox7.Text)
+
+        IO.File.WriteAllBytes(jex, {})
+        PickFile(f, f.OpenFileDialog2, "OpenFileDialog2_FileOk", jex)
+        Run(f, "spet1_Click")
+        Run(f, "spet2_Click")
+        Assert.Equal("fail", f.ssd.Text)
     End Sub
 
     <Fact>
@@ -187,6 +201,10 @@ Public Class Form3Tests
         OnModal(Sub(m) boxes = String.Join(",", m.Controls.OfType(Of CheckBox).Where(Function(c) c.Checked).Select(Function(c) c.Text)))
         Run(f, "Button17_Click")
         Assert.Equal("bit 0,bit 2,bit 13", boxes)
+        f.TextBox18.Text = CStr(&H45)
+        OnModal(Sub(m) boxes = String.Join(",", m.Controls.OfType(Of CheckBox).Where(Function(c) c.Checked).Select(Function(c) c.Text)))
+        Run(f, "Button17_Click")
+        Assert.Equal("bit 0,bit 2", boxes)
     End Sub
 
     <Fact>
@@ -199,6 +217,16 @@ Public Class Form3Tests
         f.CheckBox16.Checked = False
         Assert.Equal("8197", f.TextBox32.Text)
         Assert.Equal(8197, Reg(f, 72))
+        f.TextBox32.Text = "65"
+        f.CheckBox16.Checked = True
+        f.CheckBox16.Checked = False
+        Assert.Equal(65, Reg(f, 72))
+
+        f.TextBox33.Text = CStr(&H13)
+        f.CheckBox17.Checked = True
+        Assert.False(f.CheckBox103.Checked)
+        f.CheckBox17.Checked = False
+        Assert.Equal(&H13, Reg(f, 70))
 
         f.TextBox31.Text = "2"
         f.CheckBox15.Checked = True

@@ -229,6 +229,7 @@ Public Class HS57Tests
         Assert.False(f.text_failsafe_info.Visible)
         f.text_failsafe_info.Text = "valdania"
         Assert.True(f.TabControl1.Visible)
+        Assert.True(f.GroupBox16.Enabled)
         f.TabControl1.SelectedTab = f.TabPage2
         f.Button8.PerformClick()
         Assert.Equal("512", f.TextBox9.Text)
