@@ -38,7 +38,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D1_ConnectReadsTheServoAndUncheckingDisconnects()
+    Public Sub ConnectReadsTheServoAndUncheckingDisconnects()
         Dim f = Open(False)
         Assert.Equal(Color.Green, f.Panel1.BackColor)
         f.Connect.Checked = True
@@ -64,7 +64,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D2_ProgramGroupWritesTheServo()
+    Public Sub ProgramGroupWritesTheServo()
         Dim f = Open()
         f.ComboBox1.Text = "7"
         f.Button15.PerformClick()
@@ -83,7 +83,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D3_SaveThenOpenWritesEveryRegisterBack()
+    Public Sub SaveThenOpenWritesEveryRegisterBack()
         Dim f = Open()
         Dim file = IO.Path.Combine(tmp, "d3.HDP")
         f.TextBox35.Text = "1000"
@@ -106,7 +106,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D4_ServiceTabsOpenReadAndWrite()
+    Public Sub ServiceTabsOpenReadAndWrite()
         Dim f = Open()
         f.Servo_ID.Text = "625"
         For i = 1 To 3
@@ -128,7 +128,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D5_ExportsWriteTextReports()
+    Public Sub ExportsWriteTextReports()
         Dim f = Open()
         Dim report = IO.Path.Combine(tmp, "d5.txt")
         f.TextBox107.Text = "11"
@@ -155,7 +155,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D6_FirmwareUploadVerifies()
+    Public Sub FirmwareUploadVerifies()
         Dim f = Open()
         Dim jex = IO.Path.Combine(tmp, "fw.jex")
         IO.File.WriteAllBytes(jex, Enumerable.Range(1, 40).Select(Function(i) CByte(i * 7 Mod 256)).ToArray())
@@ -174,7 +174,7 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub D7_StartWindowMenuRewritesTheLog()
+    Public Sub StartWindowMenuRewritesTheLog()
         Dim f = Open(False)
         f.DToolStripMenuItem_d.PerformClick()
         Assert.Equal("1", IO.File.ReadAllLines(log)(1))

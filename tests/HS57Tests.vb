@@ -1,4 +1,4 @@
-''' <summary>The HS-5/7 window (frmWin5xxx7xxx) against the stand-in servo: one test per job W1–W10
+''' <summary>The HS-5/7 window (frmWin5xxx7xxx) against the stand-in servo: one test per job
 ''' through the window's own handlers, then the rules they rest on.</summary>
 Public Class HS57Tests
     Implements IDisposable
@@ -48,7 +48,7 @@ Public Class HS57Tests
     End Function
 
     <Fact>
-    Public Sub S1_Line2Of3OpensThisWindow_S2_StartWindowBringsTheStartWindowBack()
+    Public Sub Line2Of3OpensThisWindow_StartWindowBringsTheStartWindowBack()
         IO.File.WriteAllText(log, vbCr & "3")
         Dim s As New MelreZo.SplashScreen2
         s.Show()
@@ -63,7 +63,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W1_LoadHandshakeFillsTheWindow_Timer6NoticesUnplug_ConnectRestarts()
+    Public Sub LoadHandshakeFillsTheWindow_Timer6NoticesUnplug_ConnectRestarts()
         Dim f = Connected()
         Assert.Equal(Color.Green, f.panel_interface_connection.BackColor)
         Assert.Equal({"HS-7XXX", "35", "20", "1500", "500", "128"}, {f.Model_name.Text, f.Verdion_value.Text, f.kp_min.Text, f.sref.Text, f.ioffset.Text, f.apos.Text})
@@ -81,7 +81,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W2_ReadFactory_WriteAll_ProgramReset()
+    Public Sub ReadFactory_WriteAll_ProgramReset()
         Dim f = Connected()
         f.kv.Text = "30"
         f.kv_button.PerformClick()
@@ -100,7 +100,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W3_SaveThenOpenOfAnHhpFileRoundTrips()
+    Public Sub SaveThenOpenOfAnHhpFileRoundTrips()
         Dim f = Connected()
         Dim file = IO.Path.GetTempFileName()
         f.SaveFileDialog1.FileName = file
@@ -117,7 +117,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W4_AParameterButtonsWriteIsReadBackByRefresh()
+    Public Sub AParameterButtonsWriteIsReadBackByRefresh()
         Dim f = Connected()
         f.sref.Text = "1520"
         f.sref_button.PerformClick()
@@ -132,7 +132,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W5_FailSafeDirectionAndResolutionWriteTheServo()
+    Public Sub FailSafeDirectionAndResolutionWriteTheServo()
         Dim f = Connected()
         f.Fail_Sfae.Checked = True
         Assert.Equal(2, Peek(f, 27))
@@ -145,7 +145,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W6_PositionButtonsMoveTheServoThroughTimer1()
+    Public Sub PositionButtonsMoveTheServoThroughTimer1()
         Dim f = Connected()
         f.btn_pos_1800.PerformClick()
         Assert.Equal(1800, f.Manual2.Value)
@@ -156,7 +156,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W7_AutoSweepsAndStepsBetweenTheLimits_StopCentres()
+    Public Sub AutoSweepsAndStepsBetweenTheLimits_StopCentres()
         Dim f = Connected()
         f.HScrollBar_auto.Value = 100
         f.btn_auto_START.Checked = True
@@ -178,7 +178,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W8_FailSafeTest_Speed_OverloadProtection_DeadBand()
+    Public Sub FailSafeTest_Speed_OverloadProtection_DeadBand()
         Dim f = Connected()
         f.btn_pos_1800.PerformClick()
         Pump(300)
@@ -199,7 +199,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W9_EpaSettingCentreSliderLeft_ThenCancel()
+    Public Sub EpaSettingCentreSliderLeft_ThenCancel()
         Dim f = Connected()
         f.chk_EPA_Setting.Checked = True
         Pump(100)
@@ -218,7 +218,7 @@ Public Class HS57Tests
     End Sub
 
     <Fact>
-    Public Sub W10_TenClicksShowThePasswordBox_RcdAndValdania_ServiceControls()
+    Public Sub TenClicksShowThePasswordBox_RcdAndValdania_ServiceControls()
         Dim f = Connected()
         For k = 1 To 10
             Run(f, "connected_Click")

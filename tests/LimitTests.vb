@@ -25,7 +25,7 @@ Public Class LimitTests
     End Function
 
     <Fact>
-    Public Sub L1_ValuesGoInAndComeBackOnOk()
+    Public Sub ValuesGoInAndComeBackOnOk()
         Dim dlg = ShowLimit(Sub(d)
                                 Assert.Equal(40D, d.num_ohp_in_temper.Value)
                                 Assert.Equal(25D, d.num_ohp_out_temper.Value)

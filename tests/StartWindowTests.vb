@@ -11,7 +11,7 @@ Public Class StartWindowTests
     End Sub
 
     <Fact>
-    Public Sub S1_StartWindowShowsOneButtonPerWindow()
+    Public Sub StartWindowShowsOneButtonPerWindow()
         Dim s As New MelreZo.SplashScreen2
         s.Show()
         Pump(100)
@@ -20,7 +20,7 @@ Public Class StartWindowTests
     End Sub
 
     <Fact>
-    Public Sub S2_StartWindowCheckBoxShowsTheStartWindowEvenWhenTheLogSkipsIt()
+    Public Sub StartWindowCheckBoxShowsTheStartWindowEvenWhenTheLogSkipsIt()
         IO.File.WriteAllText(log, vbLf & "1" & vbLf)
         Dim s As New MelreZo.SplashScreen2
         s.Show()
