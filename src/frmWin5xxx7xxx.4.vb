@@ -116,13 +116,13 @@ Partial Public Class frmWin5xxx7xxx
         data = kp_min.Text
         ' CInt raises an exception on non-numeric text here, before read_write_eep runs, so
         ' nothing is sent.
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 129
         data = kp_min.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -134,19 +134,19 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 1
         data = kp_max.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 130
         data = kp_max.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 128
         data = kp_max.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -154,13 +154,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 2
         data = kpj.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 131
         data = kpj.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -168,13 +168,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 3
         data = kd.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 132
         data = kd.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -182,13 +182,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 4
         data = kdj.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 133
         data = kdj.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 6
         data = kv.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
@@ -210,13 +210,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 5
         data = asccnt.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 134
         data = asccnt.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -228,13 +228,13 @@ Partial Public Class frmWin5xxx7xxx
         ' split as 6000 \ 256 = 23 and 6000 Mod 256 = 112. CInt rounds the product before the
         ' split.
         data = (CInt(ioffset.Text * 4) \ 256)
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 8
         data = (CInt(ioffset.Text * 4) Mod 256)
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         ' Branch order matters: versions above 30 come first, then 22 or 24 with CheckBox1 clear,
@@ -289,13 +289,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H64
         address = 136
         data = (CInt(ioffset.Text * 4) \ 256)
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 137
         data = (CInt(ioffset.Text * 4) Mod 256)
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -308,25 +308,25 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 13
         data = CInt(imin.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 14
         data = CInt(imin.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 142
         data = CInt(imin.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 143
         data = CInt(imin.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -334,25 +334,25 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 15
         data = CInt(imax.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 16
         data = CInt(imax.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 144
         data = CInt(imax.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 145
         data = CInt(imax.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -360,25 +360,25 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 9
         data = CInt(smin.Text * 4) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 10
         data = CInt(smin.Text * 4) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 138
         data = CInt(smin.Text * 4) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 139
         data = CInt(smin.Text * 4) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -386,13 +386,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 17
         data = CInt(sref.Text * 4) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 18
         data = CInt(sref.Text * 4) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
         ' Same cancelling expression but divided by 127.85, so ioffset_M becomes 512 * 1500 /
         ' 127.85, about 6007.04, until the next offset write resets it to 6000.
@@ -402,13 +402,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H64
         address = 146
         data = CInt(sref.Text * 4) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 147
         data = CInt(sref.Text * 4) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -417,25 +417,25 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 11
         data = CInt(smax.Text * 4) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 12
         data = CInt(smax.Text * 4) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 140
         data = CInt(smax.Text * 4) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 141
         data = CInt(smax.Text * 4) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -443,7 +443,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 19
         data = apos.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
 
@@ -466,7 +466,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H64
         address = 150
         data = apos.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -474,7 +474,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 20
         data = aneg.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         If (Verdion_value.Text > 30) Then
@@ -495,7 +495,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H64
         address = 151
         data = aneg.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -503,25 +503,25 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 21
         data = CInt(fs_time.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 22
         data = CInt(fs_time.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 150
         data = CInt(fs_time.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 151
         data = CInt(fs_time.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -532,25 +532,25 @@ Partial Public Class frmWin5xxx7xxx
         ' The stored failsafe value is fpos * 4 plus a (1500 - sref) / 4 correction. With fpos =
         ' 1500 and sref = 1500 this is 6000, written as high byte 23 and low byte 112.
         data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 26
         data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 148
         data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 149
         data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -558,25 +558,25 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 23
         data = CInt(ms_time.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 24
         data = CInt(ms_time.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 152
         data = CInt(ms_time.Text) \ 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 153
         data = CInt(ms_time.Text) Mod 256
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -585,13 +585,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 27
         data = status.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 156
         data = status.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -600,13 +600,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 29
         data = type.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 159
         data = type.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -614,13 +614,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 32
         data = diss_limit.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 161
         data = diss_limit.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -628,13 +628,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 33
         data = stell_limit.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 162
         data = stell_limit.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -642,13 +642,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 34
         data = high_reg.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 164
         data = high_reg.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -656,13 +656,13 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H62
         address = 35
         data = stretch.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 164
         data = stretch.Text
-        buf5(address) = CInt(data)
+        buf5(address) = data
         read_write_eep()
     End Sub
 
