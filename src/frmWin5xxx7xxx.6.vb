@@ -469,8 +469,7 @@ Partial Public Class frmWin5xxx7xxx
         BW = New System.IO.BinaryWriter(System.IO.File.Create(SaveFileDialog1.FileName))
         For c = 0 To 36
             BW.Seek(c, System.IO.SeekOrigin.Begin)
-            ' The conversion to Byte throws OverflowException for a value outside 0 to 255.
-            BW.Write(CType(buf5(c), Byte))
+            BW.Write(buf5(c))
         Next
         BW.Close()
         MessageBox.Show("Save completed.!!", "Message")
