@@ -198,11 +198,12 @@ Public Class Form3Tests
         f.TextBox18.Text = CStr(&H2005)
         f.TextBox1.Text = "0"
         Dim boxes As String = ""
-        OnModal(Sub(m) boxes = String.Join(",", m.Controls.OfType(Of CheckBox).Where(Function(c) c.Checked).Select(Function(c) c.Text)))
+        Dim readBoxes As Action(Of Form) = Sub(m) boxes = String.Join(",", m.Controls.OfType(Of CheckBox).Where(Function(c) c.Checked).Select(Function(c) c.Text))
+        OnModal(readBoxes)
         Run(f, "Button17_Click")
         Assert.Equal("bit 0,bit 2,bit 13", boxes)
         f.TextBox18.Text = CStr(&H45)
-        OnModal(Sub(m) boxes = String.Join(",", m.Controls.OfType(Of CheckBox).Where(Function(c) c.Checked).Select(Function(c) c.Text)))
+        OnModal(readBoxes)
         Run(f, "Button17_Click")
         Assert.Equal("bit 0,bit 2", boxes)
     End Sub
