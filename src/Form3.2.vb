@@ -111,13 +111,6 @@ Partial Public Class Form3
         TextBox10.Text = CStr((glowVersion >> 16))
         TextBox12.Text = CStr((glowVersion))
 
-        ' start_open is False on first load, so the device is opened here and not in Connect.
-        If start_open = False Then
-            SI_SetTimeouts(1000, 1000)
-            SI_Open(cNumDevices, gHandle)
-            SI_SetBaudRate(gHandle, 115200)
-            SI_SetFlowControl(gHandle, 0, 1, 1, 0, 0, 0)
-        End If
         sbuf(10) = ""
 
         If gNumDevices > 0 Then
@@ -143,6 +136,14 @@ Partial Public Class Form3
             Next
         End If
         sbuf(4) = sbuf(10)
+        ' start_open is False on first load, so the device is opened here, once the loop above has
+        ' found its index, and not in Connect.
+        If start_open = False Then
+            SI_SetTimeouts(1000, 1000)
+            SI_Open(cNumDevices, gHandle)
+            SI_SetBaudRate(gHandle, 115200)
+            SI_SetFlowControl(gHandle, 0, 1, 1, 0, 0, 0)
+        End If
         Timer4.Stop()
     End Sub
 #End Region

@@ -39,6 +39,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub ConnectReadsTheServoAndUncheckingDisconnects()
+        SIStub_SetAttached(2)
         Dim f = Open(False)
         Assert.Equal(Color.Green, f.Panel1.BackColor)
         f.Connect.Checked = True

@@ -144,7 +144,8 @@ int SI_GetNumDevices(int *n) { *n = attached; return 0; }
 int SI_GetProductString(int dev, char *buf, int flags)
 {
     (void)flags;
-    if (attached && dev == 0) memcpy(buf, product, sizeof product);
+    if (dev == attached - 1) memcpy(buf, product, sizeof product);
+    else if (dev < attached) memcpy(buf, "another USB device", 19);
     return 0;
 }
 
@@ -152,7 +153,7 @@ int SI_GetDriverVersion(int *hi, int *lo) { *hi = 3 << 16 | 2; *lo = 1 << 16; re
 
 int SI_Open(int dev, void **h)
 {
-    if (!attached || dev != 0) return 0xFF;
+    if (!attached || dev != attached - 1) return 0xFF;
     *h = HANDLE;
     is_open = 1;
     rx_len = 0;
@@ -233,6 +234,7 @@ int SI_Read(void *h, uint8_t *buf, int n, int *got, void *o)
 }
 
 /* Test hooks, not part of USBXpress: plug or unplug the interface, and power the servo up anew. */
+/* SIStub_SetAttached(n): n USB devices, the interface being the last; 0 unplugs it. */
 void SIStub_SetAttached(int on) { attached = on; if (!on) is_open = 0; }
 void SIStub_Reset(void) { is_open = 0; rx_len = 0; hs_ready = 0; baud = 0; reset_servo(); }
 
