@@ -242,7 +242,7 @@ Partial Public Class Form3
                     ' only on a match or at 200.
                     ok = "FAIL"
                     TextBox7.Text = CStr(return_p(j)) & "," & CStr(return_p(j + 1)) & "," & CStr(return_p(j + 2)) & "," & CStr(return_p(j + 3)) & "," & CStr(return_p(j + 4)) & "," & CStr(return_p(j + 5)) & "," & CStr(return_p(j + 6)) & "," & CStr(return_p(j + 7)) & "," & CStr(return_p(j + 8))
-                    If sv2 = False Then
+                    If sv2 = False Or Setting.Checked = False Then
                         If sv = False Then
                             counter = counter + 1
                             Reset_text.Text = CStr(counter)
@@ -264,7 +264,7 @@ Partial Public Class Form3
                         End If
                     End If
 
-                    ' With sv2 True and Setting unchecked, no counter runs here. Reaching 200 with
+                    ' With sv2 True and Setting unchecked, the counters above run. Reaching 200 with
                     ' Setting checked also unlocks Setting and Servo_ID.
                     If sv2 = True Then
                         If Setting.Checked = True Then
