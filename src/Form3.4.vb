@@ -32,11 +32,15 @@ Partial Public Class Form3
         sv = True
         address = &HC
         read_return()
-        ' There is no retry limit. The click blocks until ok equals "OK".
-        Do Until ok = "OK"
+        ' read_return gives up with "FAIL" after its own retries. Nine more reads follow; if they
+        ' all fail, the click ends without writing.
+        Dim tries As Integer
+        Do Until ok = "OK" Or tries = 9
             read_return()
+            tries = tries + 1
         Loop
         sv = False
+        If ok <> "OK" Then Exit Sub
         ' This shows the scroll position as an offset from EPA.Minimum.
         Label5.Text = EPA.Value - EPA.Minimum
         address = &HB0
