@@ -221,14 +221,14 @@ Partial Public Class frmWin5xxx7xxx
         address = 148
         ' This is the same 16-bit value, split high byte first. With sref = 1500 it is 6000,
         ' giving 23 here and 112 at address 149.
-        data = (6000 + (1500 - sref.Text) / 4) \ 256UI
+        data = CInt(6000 + (1500 - sref.Text) / 4) \ 256UI
         buf5(address) = CByte(data)
         read_write_eep()
 
 
         cmd = 100
         address = 149
-        data = (6000 + (1500 - sref.Text) / 4) Mod 256UI
+        data = CInt(6000 + (1500 - sref.Text) / 4) Mod 256UI
         buf5(address) = CByte(data)
         read_write_eep()
 
@@ -481,13 +481,13 @@ Partial Public Class frmWin5xxx7xxx
         address = 148
         ' This is the fail-safe position in quarter units plus the sref correction, high byte here
         ' and low byte at 149. fpos = 1500 and sref = 1500 give 23 and 112.
-        data = (CInt(fpos.Text * 4) + (1500 - sref.Text) / 4) \ 256UI
+        data = CInt(CInt(fpos.Text * 4) + (1500 - sref.Text) / 4) \ 256UI
         buf5(address) = CByte(data)
         read_write_eep()
 
         cmd = 100
         address = 149
-        data = (CInt(fpos.Text * 4) + (1500 - sref.Text) / 4) Mod 256UI
+        data = CInt(CInt(fpos.Text * 4) + (1500 - sref.Text) / 4) Mod 256UI
         buf5(address) = CByte(data)
         read_write_eep()
 

@@ -54,6 +54,14 @@ Partial Public Class frmWin5xxx7xxx
         apos.Text = buf5(19)
         aneg.Text = buf5(20)
         status.Text = buf5(27)
+        ' Fail_Sfae and Direction follow the factory status as read_servo sets them, so that their
+        ' handlers add to and take from this value.
+        fs_open = False
+        Fail_Sfae.Checked = status.Text >= 2
+        Fail_Sfae.Text = If(Fail_Sfae.Checked, "ON", "OFF")
+        Direction.Checked = status.Text Mod 2 = 1
+        Direction.Text = If(Direction.Checked, "CW", "CCW")
+        fs_open = True
         fs_time.Text = buf5(21) * 256 + buf5(22)
         type.Text = buf5(29)
         diss_limit.Text = buf5(32)
@@ -202,6 +210,7 @@ Partial Public Class frmWin5xxx7xxx
         cmd = &H64
         address = 135
         data = kv.Text
+        buf5(address) = data
         read_write_eep()
     End Sub
 
@@ -529,27 +538,28 @@ Partial Public Class frmWin5xxx7xxx
         lbl_failsafe_test_value.Text = fpos.Text 'added 3/12/2016
         cmd = &H62
         address = 25
-        ' The stored failsafe value is fpos * 4 plus a (1500 - sref) / 4 correction. With fpos =
-        ' 1500 and sref = 1500 this is 6000, written as high byte 23 and low byte 112.
-        data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) \ 256
+        ' The stored failsafe value is fpos * 4 plus a (1500 - sref) / 4 correction, rounded to a
+        ' whole number before it is split. With fpos = 1500 and sref = 1500 this is 6000, written
+        ' as high byte 23 and low byte 112.
+        data = CInt(CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) \ 256
         buf5(address) = data
         read_write_eep()
 
         cmd = &H62
         address = 26
-        data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) Mod 256
+        data = CInt(CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) Mod 256
         buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 148
-        data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) \ 256
+        data = CInt(CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) \ 256
         buf5(address) = data
         read_write_eep()
 
         cmd = &H64
         address = 149
-        data = (CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) Mod 256
+        data = CInt(CInt(fpos.Text * 4) + ((1500 - sref.Text) / 4)) Mod 256
         buf5(address) = data
         read_write_eep()
     End Sub

@@ -85,10 +85,12 @@ Public Class HS57Tests
         Dim f = Connected()
         f.kv.Text = "30"
         f.kv_button.PerformClick()
+        f.Direction.Checked = True
         f.Factory_Para.Checked = True
         f.Button17.PerformClick()
         Assert.Equal("64", f.kv.Text)
         Assert.Equal(30, Peek(f, 6))
+        Assert.False(f.Direction.Checked)
         f.btn_write_all_param.PerformClick()
         Assert.Equal(64, Peek(f, 6))
         f.kv.Text = "30"
@@ -96,7 +98,8 @@ Public Class HS57Tests
         f.btn_program_reset.PerformClick()
         Assert.Equal(64, Peek(f, 6))
         Assert.Equal("64", f.kv.Text)
-        Assert.Equal({"completed!!", "completed!!", "completed!!"}, Messages)
+        Dim reconnect = "To apply the settings, re-connect the servo!!"
+        Assert.Equal({reconnect, reconnect, "completed!!", "completed!!", "completed!!"}, Messages)
     End Sub
 
     <Fact>
@@ -129,6 +132,10 @@ Public Class HS57Tests
         f.btn_write_all_param.PerformClick()
         Assert.Equal(100, Peek(f, 20))
         Assert.Equal(0, Enumerable.Range(0, 29).Sum(Function(a) Peek(f, a)) Mod 256)
+        f.sref.Text = "1502"
+        f.fpos.Text = "1536"
+        f.fpos_button.PerformClick()
+        Assert.Equal(6144, Peek(f, 25) * 256 + Peek(f, 26))
     End Sub
 
     <Fact>
@@ -265,6 +272,10 @@ Public Class HS57Tests
         f.kv_button.PerformClick()
         Assert.Equal(152, Peek(f, 6))
         Assert.Equal(0, Enumerable.Range(0, 29).Sum(Function(a) Peek(f, a)) Mod 256)
+        Dim ram = Peek(f, 157)
+        f.kv.Text = "153"
+        f.kv_button.PerformClick()
+        Assert.Equal((ram + 255) Mod 256, Peek(f, 157))
     End Sub
 
     <Fact>
