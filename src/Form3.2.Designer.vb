@@ -628,6 +628,7 @@ Partial Class Form3
         Me.TrackBar3.LargeChange = 1
         Me.TrackBar3.Location = New System.Drawing.Point(327, 468)
         Me.TrackBar3.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.TrackBar3.Maximum = 11
         Me.TrackBar3.Minimum = 1
         Me.TrackBar3.Name = "TrackBar3"
         Me.TrackBar3.Size = New System.Drawing.Size(109, 37)

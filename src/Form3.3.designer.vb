@@ -533,6 +533,7 @@ Partial Class Form3
         Me.HScrollBar2.Cursor = System.Windows.Forms.Cursors.Default
         Me.HScrollBar2.Location = New System.Drawing.Point(294, 518)
         Me.HScrollBar2.Maximum = 4104
+        Me.HScrollBar2.Minimum = 819
         Me.HScrollBar2.Name = "HScrollBar2"
         Me.HScrollBar2.Size = New System.Drawing.Size(208, 20)
         Me.HScrollBar2.TabIndex = 130

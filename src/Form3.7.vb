@@ -196,9 +196,12 @@ Partial Public Class Form3
         ' Only values 1 to 40 move TrackBar3, giving 1 to 11. Value / 4 + 1 is a Double that is
         ' rounded to even on assignment: 6 gives 2.5 and lands on 2, 10 gives 3.5 and lands on 4.
         ' TrackBar3's range must cover 1 to 11 or this assignment throws
-        ' ArgumentOutOfRangeException.
+        ' ArgumentOutOfRangeException. iconoff keeps the deadband buttons it checks from applying
+        ' their preset over the value written below.
         If HScrollBar7.Value >= 1 And HScrollBar7.Value <= 40 Then
+            iconoff = 1
             TrackBar3.Value = HScrollBar7.Value / 4 + 1
+            iconoff = 0
         End If
         address = 78
         high = HScrollBar7.Value Mod 256
@@ -292,8 +295,8 @@ Partial Public Class Form3
 
     Private Sub HScrollBar2_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar2.Scroll
         If opf = 0 Then
-            ' Setting Value in code does not raise HScrollBar3's Scroll event. It throws
-            ' ArgumentOutOfRangeException if HScrollBar2's value lies outside HScrollBar3's range.
+            ' Setting Value in code does not raise HScrollBar3's Scroll event. HScrollBar2's range,
+            ' 819 to 4104, lies inside HScrollBar3's.
             HScrollBar3.Value = HScrollBar2.Value
             TextBox83.Text = HScrollBar2.Value
             ' This shows the position as a percentage of 4095, rounded to a whole number: 2048

@@ -290,6 +290,11 @@ Partial Public Class Form3
         low = TextBox74.Text \ 256
         write_p()
 
+        address = &HBC
+        high = CInt(TextBox85.Text) Mod 256
+        low = TextBox85.Text \ 256
+        write_p()
+
         address = &H3C
         high = CInt(TextBox89.Text) Mod 256
         low = TextBox89.Text \ 256
@@ -388,7 +393,7 @@ Partial Public Class Form3
         ' Word k of the file maps to a fixed control. Words 15 to 17 are not shown anywhere.
         ComboBox3.Text = bufRP(0)
         ComboBox1.Text = ComboBox3.Text
-        ComboBox2.Text = bufRP(1)
+        ComboBox2.SelectedIndex = bufRP(1)
         TextBox35.Text = bufRP(2)
         TextBox34.Text = bufRP(3)
         ' Setting a scroll or track bar Value outside its Minimum to Maximum throws

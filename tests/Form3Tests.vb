@@ -89,14 +89,20 @@ Public Class Form3Tests
         Dim file = IO.Path.Combine(tmp, "d3.HDP")
         f.TextBox35.Text = "1000"
         Run(f, "Button23_Click")
+        f.TextBox85.Text = "77"
+        Run(f, "Button78_Click")
         PickFile(f, f.SaveFileDialog1, "SaveFileDialog1_FileOk", file)
         f.SAVE.PerformClick()
         Assert.Contains("Save completed.!!", Messages)
         Assert.Equal(162, New IO.FileInfo(file).Length)
+        Dim baud = f.ComboBox2.SelectedIndex
 
         f.TextBox35.Text = "5"
         Run(f, "Button23_Click")
         Assert.Equal(5, Reg(f, 56))
+        f.TextBox85.Text = "5"
+        Run(f, "Button78_Click")
+        f.ComboBox2.SelectedIndex = (baud + 1) Mod f.ComboBox2.Items.Count
         PickFile(f, f.OpenFileDialog1, "OpenFileDialog1_FileOk", file)
         f.OPEN.PerformClick()
         Dim t = DateTime.Now.AddSeconds(20)
@@ -104,6 +110,8 @@ Public Class Form3Tests
             Pump(100)
         Loop
         Assert.Equal(1000, Reg(f, 56))
+        Assert.Equal(77, Reg(f, 188))
+        Assert.Equal(baud, Reg(f, 52))
     End Sub
 
     <Fact>
@@ -126,6 +134,11 @@ Public Class Form3Tests
         f.TextBox77.Text = "4321"
         Run(f, "Button55_Click")
         Assert.Equal(4321, Reg(f, 204))
+        For Each v In {7, 40}
+            f.HScrollBar7.Value = v
+            Run(f, "HScrollBar7_Scroll", f.HScrollBar7, New ScrollEventArgs(ScrollEventType.ThumbPosition, v))
+            Assert.Equal(v, Reg(f, 78))
+        Next
     End Sub
 
     <Fact>
