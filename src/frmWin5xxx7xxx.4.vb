@@ -521,14 +521,16 @@ Partial Public Class frmWin5xxx7xxx
         buf5(address) = data
         read_write_eep()
 
+        ' The RAM copy of addresses 19 to 26 sits at 148 to 155: fpos at 148, apos at 150, aneg at
+        ' 151, ms_time at 152 and fs_time at 154.
         cmd = &H64
-        address = 150
+        address = 154
         data = CInt(fs_time.Text) \ 256
         buf5(address) = data
         read_write_eep()
 
         cmd = &H64
-        address = 151
+        address = 155
         data = CInt(fs_time.Text) Mod 256
         buf5(address) = data
         read_write_eep()

@@ -136,6 +136,9 @@ Public Class HS57Tests
         f.fpos.Text = "1536"
         f.fpos_button.PerformClick()
         Assert.Equal(6144, Peek(f, 25) * 256 + Peek(f, 26))
+        f.fs_time.Text = "1000"
+        f.fs_time_button.PerformClick()
+        Assert.Equal(100, Peek(f, 151))
     End Sub
 
     <Fact>
