@@ -233,8 +233,8 @@ int SI_Read(void *h, uint8_t *buf, int n, int *got, void *o)
     return 0;
 }
 
-/* Test hooks, not part of USBXpress: plug or unplug the interface, and power the servo up anew. */
-/* SIStub_SetAttached(n): n USB devices, the interface being the last; 0 unplugs it. */
+/* Test hooks, not part of USBXpress: attach n USB devices, the interface being the last (0 unplugs
+ * it), and power the servo up anew. */
 void SIStub_SetAttached(int on) { attached = on; if (!on) is_open = 0; }
 void SIStub_Reset(void) { is_open = 0; rx_len = 0; hs_ready = 0; baud = 0; reset_servo(); }
 
